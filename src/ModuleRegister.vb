@@ -10,7 +10,7 @@ Module ModuleRegister
             ' On the first run, license.txt is copied to the counter path and then overwritten
             ' with "1".
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\syscount.txt") = False Then
-                My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\license.txt", My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\syscount.txt", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\license.txt", My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\syscount.txt")
                 My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\syscount.txt", "1", False)
             Else
                 toUseCount = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\syscount.txt")

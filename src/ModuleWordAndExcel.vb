@@ -32,6 +32,10 @@ Module ModuleWordAndExcel
         oDocument = oWordApplic.Documents.Open(FileName, NothingObj, NothingObj, boolTrue, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
         oDocument.Activate()
     End Sub
+    '将书签BookMarkName处的内容替换为text
+    Public Sub ReplaceBookMark(ByVal BookMarkName As String, ByVal text As String)
+        oDocument.Bookmarks.Item(BookMarkName).Range.Text = text
+    End Sub
     '向当前word应用程序中添加文本"text"
     Public Sub InsertText(ByVal text As String)
         ' Types at the current selection, so WordNew and NewDocWithModel or OpenDoc must run

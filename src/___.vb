@@ -74,7 +74,7 @@ Public Class 主窗体
         分类记录求和.Show()
     End Sub
 
-    Private Sub 立式容器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 立式容器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内压筒体封头厚度ToolStripMenuItem.Click
         内压筒体壁厚计算.MdiParent = Me
         内压筒体壁厚计算.Show()
     End Sub

@@ -1,0 +1,41 @@
+#!/usr/bin/env bash
+# ./run.sh install  installs what the program needs (Debian packages; run as root)
+# ./run.sh test     builds the program and runs its tests under Xvfb; last line "N passed, N failed"
+# ./run.sh start    builds and starts the program under Xvfb with MONO_IOMAP=all and the stand-ins
+set -eu
+cd "$(dirname "$0")"
+export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+
+display() {
+    if [ -z "${DISPLAY:-}" ]; then
+        export DISPLAY=:99
+        pgrep -f "Xvfb $DISPLAY" >/dev/null || { Xvfb "$DISPLAY" -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 2; }
+    fi
+}
+
+case "${1:-}" in
+install)
+    apt-get update -qq
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb >/dev/null
+    ;;
+test)
+    dotnet build tests/tests.vbproj -nologo -v q
+    display
+    out=tests/bin/Debug/net48
+    set +e
+    (cd "$out" && mono xunit.console.exe tests.dll -noshadow) | tee /tmp/xunit.log
+    set -e
+    summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/xunit.log | tail -1)
+    read -r total errors failed skipped <<<"$(echo "$summary" | tr -dc '0-9 ' | tr -s ' ')"
+    echo "$((total - errors - failed - skipped)) passed, $((errors + failed)) failed"
+    [ -n "$summary" ] && [ $((errors + failed)) -eq 0 ]
+    ;;
+start)
+    dotnet build src/part.vbproj -nologo -v q
+    display
+    cd src/bin/Debug/net48 && exec mono part.exe
+    ;;
+*)
+    sed -n '2,4p' "$0"; exit 2
+    ;;
+esac
