@@ -23,7 +23,7 @@ test)
     display
     out=tests/bin/Debug/net48
     set +e
-    (cd "$out" && mono xunit.console.exe tests.dll -noshadow) | tee /tmp/xunit.log
+    (cd "$out" && mono xunit.console.exe tests.dll -noshadow "${@:2}") | tee /tmp/xunit.log
     set -e
     summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/xunit.log | tail -1)
     read -r total errors failed skipped <<<"$(echo "$summary" | tr -dc '0-9 ' | tr -s ' ')"

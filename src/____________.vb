@@ -26,7 +26,7 @@ Partial Public Class 内压筒体壁厚计算
       End Try
    End Sub
 
-   Private Sub RadioButton21BanCai_CheckedChanged(sender As System.Object, e As System.EventArgs)
+   Private Sub RadioButton21BanCai_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton21BanCai.CheckedChanged
       Try
          '****************
          '列出板材并写入文件
@@ -45,7 +45,7 @@ Partial Public Class 内压筒体壁厚计算
       End Try
    End Sub
 
-   Private Sub RadioButton21GuanCai_CheckedChanged(sender As System.Object, e As System.EventArgs)
+   Private Sub RadioButton21GuanCai_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton21GuanCai.CheckedChanged
       Try
          '****************
          '列出管材并写入文件
@@ -63,7 +63,7 @@ Partial Public Class 内压筒体壁厚计算
       End Try
    End Sub
 
-   Private Sub RadioButton21DuanJian_CheckedChanged(sender As System.Object, e As System.EventArgs)
+   Private Sub RadioButton21DuanJian_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton21DuanJian.CheckedChanged
       Try
          '****************
          '列出锻件并写入文件
@@ -81,7 +81,7 @@ Partial Public Class 内压筒体壁厚计算
       End Try
    End Sub
 
-   Private Sub CheckBox21ZhiDingGangBanFuPianCha_CheckedChanged(sender As System.Object, e As System.EventArgs)
+   Private Sub CheckBox21ZhiDingGangBanFuPianCha_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox21ZhiDingGangBanFuPianCha.CheckedChanged
       '*********************
       '将参数写入文件中
       '*********************

@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft Word's interop assembly (Microsoft.Office.Interop.Word): Word can't run
 ' here. Documents.Add reads the template as plain text in which each bookmark is written as
 ' [name]; filling a bookmark puts the text in place of that mark. Each change writes the active
-' document's text to temp/word-document.txt beside the program, where the report can be read.
+' document's text to temp/word-document.txt beside the program, where the report can be read;
+' a bookmark not filled shows nothing there, as in Word.
 Imports System.IO
 
 Namespace Microsoft.Office.Interop.Word
@@ -54,7 +55,7 @@ Namespace Microsoft.Office.Interop.Word
         Friend Sub Write()
             Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "temp")
             Directory.CreateDirectory(Folder)
-            File.WriteAllText(Path.Combine(Folder, "word-document.txt"), Text)
+            File.WriteAllText(Path.Combine(Folder, "word-document.txt"), System.Text.RegularExpressions.Regex.Replace(Text, "\[[^\[\]\r\n]+\]", ""))
         End Sub
     End Class
 

@@ -89,7 +89,7 @@ static void find(const char *text, const char *section, const char *key, const c
     }
 }
 
-int GetPrivateProfileStringA(const char *section, const char *key, const char *fallback,
+static int get_profile(const char *section, const char *key, const char *fallback,
                              char *buffer, int size, const char *file)
 {
     long length;
@@ -112,7 +112,7 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *f
     return (int)n;
 }
 
-int WritePrivateProfileStringA(const char *section, const char *key, const char *value,
+static int write_profile(const char *section, const char *key, const char *value,
                                const char *file)
 {
     long length;
@@ -142,4 +142,42 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
     free(path);
     free(text);
     return 1;
+}
+
+
+/* Mono passes a VB Declare's String in UTF-8 and, after the call, reads each one back as many
+   bytes as the string had characters, which cuts a Chinese character in two and throws. The
+   strings that are only read here are therefore given back as that many plain characters (the
+   callers pass copies, and do not look at them again), and the buffer is padded with spaces, so
+   that what Mono reads back is whole. */
+static void give_back(char *s)
+{
+    size_t chars = 0;
+    const unsigned char *c;
+    if (!s) return;
+    for (c = (const unsigned char *)s; *c; c++) if ((*c & 0xC0) != 0x80) chars++;
+    memset(s, '?', chars);
+    s[chars] = 0;
+}
+
+int GetPrivateProfileStringA(char *section, char *key, char *fallback, char *buffer, int size,
+                             char *file)
+{
+    int n = get_profile(section, key, fallback, buffer, size, file);
+    if (size > n + 1) memset(buffer + n + 1, ' ', size - n - 1);
+    give_back(section);
+    give_back(key);
+    give_back(fallback);
+    give_back(file);
+    return n;
+}
+
+int WritePrivateProfileStringA(char *section, char *key, char *value, char *file)
+{
+    int done = write_profile(section, key, value, file);
+    give_back(section);
+    give_back(key);
+    give_back(value);
+    give_back(file);
+    return done;
 }

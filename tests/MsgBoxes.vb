@@ -27,3 +27,13 @@ Public Module MsgBoxes
         Return seen
     End Function
 End Module
+
+''' <summary>
+''' Raises what a user's key press, hover or cell click raises, through the control's own
+''' protected On… method.
+''' </summary>
+Public Module UserInput
+    Public Sub Raise(ByVal control As Object, ByVal method As String, ByVal args As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
+    End Sub
+End Module
