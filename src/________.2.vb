@@ -3,7 +3,9 @@ Imports Microsoft.Office.Interop.Word
 Partial Public Class 内压筒体壁厚计算
     Inherits System.Windows.Forms.Form
 
-    Dim RecFilePath As String
+    ' Empty, not Nothing, until Load names the record: the designer checks a test-type button
+    ' before that, and its handler writes through here (Mono cannot pass Nothing to kernel32).
+    Dim RecFilePath As String = ""
 
     ''' <summary>
     ''' Runs on every text change, including each keystroke, so the saved value tracks the box as

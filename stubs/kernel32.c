@@ -27,7 +27,7 @@ static char *slurp(const char *name, long *size)
 
 static char *unix_path(const char *name)
 {
-    char *path = strdup(name), *c;
+    char *path = strdup(name ? name : ""), *c;
     for (c = path; *c; c++) if (*c == '\\') *c = '/';
     return path;
 }
@@ -119,6 +119,7 @@ static int write_profile(const char *section, const char *key, const char *value
     char *path = unix_path(file), *text = slurp(path, &length);
     const char *line_at, *old, *old_end, *section_end;
     FILE *f;
+    if (!section || !*path) { free(path); free(text); return 0; }
     find(text, section, key ? key : "", &line_at, &old, &old_end, &section_end);
     f = fopen(path, "wb");
     if (!f) { free(path); free(text); return 0; }
