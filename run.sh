@@ -13,14 +13,24 @@ display() {
     fi
 }
 
+# The mail stand-in: Python's smtpd DebuggingServer on 127.0.0.1:25, which prints each message
+# it gets to $MAIL_LOG; the program's mail host name is pointed at this machine.
+mail() {
+    export MAIL_LOG=${MAIL_LOG:-/tmp/mail-standin.log}
+    grep -q ' smtp.qq.com$' /etc/hosts || echo '127.0.0.1 smtp.qq.com' >> /etc/hosts
+    pgrep -f 'smtpd -n -c DebuggingServer' >/dev/null ||
+        { nohup python3 -u -W ignore -m smtpd -n -c DebuggingServer 127.0.0.1:25 >>"$MAIL_LOG" 2>&1 & sleep 1; }
+}
+
 case "${1:-}" in
 install)
     apt-get update -qq
-    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb >/dev/null
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb x11-apps python3 >/dev/null
     ;;
 test)
     dotnet build tests/tests.vbproj -nologo -v q
     display
+    mail
     out=tests/bin/Debug/net48
     set +e
     (cd "$out" && mono xunit.console.exe tests.dll -noshadow "${@:2}") | tee /tmp/xunit.log
@@ -33,6 +43,7 @@ test)
 start)
     dotnet build src/part.vbproj -nologo -v q
     display
+    mail
     cd src/bin/Debug/net48 && exec mono part.exe
     ;;
 *)
