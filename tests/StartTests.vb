@@ -25,16 +25,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub EachStartAddsOneAndPastAHundredTheCheckFails()
-        Dim found As String = File.ReadAllText(CountFile)
+    Public Sub TheFirstStartWritesOneEachStartAddsOneAndPastAHundredTheCheckFails()
+        Dim found As String = If(File.Exists(CountFile), File.ReadAllText(CountFile), Nothing)
         Try
+            ' The first start copies data\license.txt to the counter and writes 1 into it.
+            File.Delete(CountFile)
+            Assert.True(CheckUseCount())
+            Assert.Equal("1", File.ReadAllText(CountFile))
             File.WriteAllText(CountFile, "99")
             Assert.True(CheckUseCount())
             Assert.Equal("100", File.ReadAllText(CountFile))
             Assert.False(CheckUseCount())
             Assert.Equal("101", File.ReadAllText(CountFile))
         Finally
-            File.WriteAllText(CountFile, found)
+            ' The count this test found is put back (or none, if there was none).
+            If found Is Nothing Then File.Delete(CountFile) Else File.WriteAllText(CountFile, found)
         End Try
     End Sub
 End Class
