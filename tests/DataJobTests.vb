@@ -7,12 +7,6 @@ Imports System.IO
 Public Class DataJobTests
     Private Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
 
-    Private Shared Function Opened(Of T As {Form, New})() As T
-        Dim form As New T
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Function Report() As String
         Return File.ReadAllText(Path.Combine(Folder, "temp", "word-document.txt"))
     End Function

@@ -3,12 +3,6 @@
 ''' and its button pressed.
 ''' </summary>
 Public Class FormTests
-    Private Shared Function Opened(Of T As {Form, New})() As T
-        Dim form As New T
-        form.Show()
-        Return form
-    End Function
-
     <Fact>
     Public Sub InterpolationGivesYBetweenTwoPoints()
         Dim form = Opened(Of 插值计算)()
@@ -45,12 +39,6 @@ Public Class FormTests
 End Class
 
 Public Class MassAndLookUpTests
-    Private Shared Function Opened(Of T As {Form, New})() As T
-        Dim form As New T
-        form.Show()
-        Return form
-    End Function
-
     <Fact>
     Public Sub FlangeMassComesFromItsDimensions()
         Dim form = Opened(Of 法兰质量)()

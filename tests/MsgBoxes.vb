@@ -33,6 +33,13 @@ End Module
 ''' protected On… method.
 ''' </summary>
 Public Module UserInput
+    ''' <summary>A form opened as its menu opens it.</summary>
+    Public Function Opened(Of T As {Form, New})() As T
+        Dim form As New T
+        form.Show()
+        Return form
+    End Function
+
     Public Sub Raise(ByVal control As Object, ByVal method As String, ByVal args As EventArgs)
         control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
     End Sub
