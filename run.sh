@@ -25,7 +25,7 @@ mail() {
 case "${1:-}" in
 install)
     apt-get update -qq
-    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb x11-apps python3 >/dev/null
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb x11-apps python3 fonts-wqy-zenhei >/dev/null
     ;;
 test)
     dotnet build tests/tests.vbproj -nologo -v q

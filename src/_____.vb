@@ -21,4 +21,12 @@ Public Class 厚壁管质量
         M = Format(M, ".##")
         TextBoxHouBiGuanZhiLiang1.Text = Str(M)
     End Sub
+    Private Sub ButtonClipboard1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClipboard1.Click
+        Try
+            My.Computer.Clipboard.SetText(TextBoxHouBiGuanZhiLiang1.Text)
+            MsgBox("成功复制到剪切板上！")
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
 End Class

@@ -331,7 +331,7 @@ Public Class 几何组合计算
     Private Sub Buttonadddanxaingjieguo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonadddanxaingjieguo1.Click
         Try
             If TextBoxchengzijieguo.Text <> "" Then
-                ListBoxdanxiangjieguo.Items.Add(TextBoxremark.Text + "×" + TextBoxchengzi5.Text + "×" + TextBoxchengzi6.Text + "=" & (Str(Val(TextBoxchengzijieguo.Text))) * Val(TextBoxchengzi5.Text) * Val(TextBoxchengzi6.Text))
+                ListBoxdanxiangjieguo.Items.Add(Str(Val(TextBoxchengzijieguo.Text) * Val(TextBoxchengzi5.Text) * Val(TextBoxchengzi6.Text)) + "/" + TextBoxremark.Text + "×" + TextBoxchengzi5.Text + "×" + TextBoxchengzi6.Text)
             Else
                 MsgBox("不能添加空项！")
                 Exit Sub
@@ -679,7 +679,7 @@ Public Class 几何组合计算
     Private Sub ComboBoxchengzi3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi3.SelectedIndexChanged
         TextBoxchengzi3.Text = ComboBoxchengzi3.SelectedItem
     End Sub
-    Private Sub TextBoxchengzi4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxchengzi4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi4.SelectedIndexChanged
         TextBoxchengzi4.Text = ComboBoxchengzi4.SelectedItem
     End Sub
     Private Sub ComboBoxchengzi5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi5.SelectedIndexChanged

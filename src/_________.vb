@@ -401,7 +401,9 @@ Public Class 汽包人孔盖厚度计算
                 If hd = 0.5 Then k1 = 1.3
                 '------------最小厚度
                 result = 0.55 * k1 * ND2 * (Val(TextBoxSheJiYaLi.Text) / Val(TextBoxXuYongYingLi.Text)) ^ 0.5
+                result = Format(result, ".##")
                 If TextBoxMingYiHouDu.Text = "" Then
+                    mingyihoud = NormalThicknessCal(result, 0, 0) '名义厚度
                     TextBoxJieLun.Text = "人孔盖最小厚度为" & Str(Format(result, ".##"))
                 Else
                     mingyihoud = Val(TextBoxMingYiHouDu.Text)

@@ -144,6 +144,7 @@ Partial Public Class 内压筒体壁厚计算
             ' allowance.
             GangBanFuPianChaOfTheCylinder = GangBanFuPianCha(Getini("筒体数据", "材料", "", RecFilePath), JisuanHouduOfTheCylinder + BiHuShuYu)
          End If
+         Writeini("筒体数据", "钢板负偏差", Str(GangBanFuPianChaOfTheCylinder), RecFilePath)
 
          '=================
          '求得钢板名义厚度
@@ -479,6 +480,24 @@ Partial Public Class 内压筒体壁厚计算
    Private Sub TextBox21FuShiYuLiang_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox21FuShiYuLiang.TextChanged
       Try
          Writeini("筒体数据", "腐蚀裕量", CheckDataInTextBox(TextBox21FuShiYuLiang), RecFilePath)
+      Catch ex As Exception
+         MsgBox(ex.ToString)
+      End Try
+   End Sub
+
+   Private Sub ButtonCopyNormalThickness_Click(sender As System.Object, e As System.EventArgs) Handles ButtonCopyNormalThickness.Click
+      Try
+         My.Computer.Clipboard.SetText(Getini("筒体数据", "名义厚度", "", RecFilePath))
+         MsgBox("成功复制到剪切板上！")
+      Catch ex As Exception
+         MsgBox(ex.ToString)
+      End Try
+   End Sub
+
+   Private Sub ButtonCopyQuality_Click(sender As System.Object, e As System.EventArgs) Handles ButtonCopyQuality.Click
+      Try
+         My.Computer.Clipboard.SetText(Getini("筒体数据", "重量", "", RecFilePath))
+         MsgBox("成功复制到剪切板上！")
       Catch ex As Exception
          MsgBox(ex.ToString)
       End Try

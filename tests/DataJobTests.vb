@@ -27,6 +27,11 @@ Public Class DataJobTests
         Assert.Equal(2, form.ListBoxzheng.Items.Count)
         Assert.StartsWith("-", CStr(form.ListBoxfu.Items(0)))
         Assert.Equal(mass, CDbl(form.TextBoxqiuhe.Text), 6)
+        ' 直接添加到单项结果框, then 求和= over the single-item list counts it.
+        form.TextBoxchengzi5.Text = "1.15"
+        form.Buttonadddanxaingjieguo1.PerformClick()
+        Assert.Empty(Caught(AddressOf form.Buttondanxiangqiuhe.PerformClick))
+        Assert.Equal(mass * 1.15, CDbl(form.TextBoxdanxiangqiuhe.Text), 4)
         Assert.Equal({"错误！"}, Caught(Sub() form.ListBoxVgongsi.SelectedIndex = -1))
         Assert.Equal({"错误！选择一个计算项！"}, Caught(AddressOf form.Buttonchengzijieguo.PerformClick))
     End Sub
@@ -44,6 +49,8 @@ Public Class DataJobTests
             Dim geometry = Opened(Of 几何组合计算)()
             Assert.Equal("2.5", geometry.TextBoxchengzi3.Text)
             Assert.Contains("42", geometry.ComboBoxchengzi3.Items.Cast(Of Object).Select(Function(item) CStr(item)))
+            geometry.ComboBoxchengzi4.SelectedItem = "4"
+            Assert.Equal("4", geometry.TextBoxchengzi4.Text)
             settings.DataGridViewChengZi.Rows(2).Cells(0).Value = "两"
             Assert.Equal({"请检查数据合法性！"}, Caught(AddressOf settings.ButtonBaoCun.PerformClick))
             Assert.Equal("2.5", Getini("乘子3", "值0", "", presets))
@@ -144,6 +151,7 @@ Public Class DataJobTests
         form.ToolStrip42.PerformClick()
         Assert.Contains("计算厚度 δ = Pc·Di/(2〔σ〕tφ - Pc) (mm)：5.57", Report())
         Assert.Contains("材料：16MnR  板材", Report())
+        Assert.Contains("钢板负偏差 C1 (mm)：.3", Report())
         form.RadioButton21DuanJian.Checked = True
         Assert.Equal("锻件", Getini("筒体数据", "材料类型", "", record))
         Assert.Contains("15CrMo", form.ComboBox21CaiLiao.Items.Cast(Of Object).Select(Function(item) CStr(item)))

@@ -29,7 +29,7 @@ Public Class HandOnTests
         ' The copy address goes only to the server, as Bcc: never into the mail's headers.
         Assert.All(mails, Sub(text) Assert.DoesNotContain("copy@mail.example", text))
         Dim body As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(mails(0).Split(ControlChars.Lf).SkipWhile(Function(line) line <> "b''").Skip(1).TakeWhile(Function(line) line.StartsWith("b'")).Select(Function(line) line.Substring(2, line.Length - 3)))))
-        Assert.Contains(Global.化工设备设计助手.My.Resources.Resources.推荐.Trim().Split(ControlChars.Lf)(0), body)
+        Assert.Contains(Global.化工设备设计助手.My.Resources.Resources.推荐.Trim().Split(ControlChars.Cr)(0) & "<br />", body)
         form.TextBoxShouJianRen4.Text = "friend.two.mail.example"
         Assert.Equal({"邮件地址格式有误！"}, Caught(AddressOf form.ButtonSend.PerformClick))
     End Sub
