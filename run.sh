@@ -13,19 +13,27 @@ display() {
     fi
 }
 
-# The mail stand-in: Python's smtpd DebuggingServer on 127.0.0.1:25, which prints each message
-# it gets to $MAIL_LOG; the program's mail host name is pointed at this machine.
+# The mail stand-in: stubs/mail, an SMTP server on 127.0.0.1:25 that takes mail only after
+# STARTTLS and prints each message it gets to $MAIL_LOG. Its certificate, for the program's mail
+# host, is made here and trusted on this machine alone; that host name is pointed at 127.0.0.1.
 mail() {
     export MAIL_LOG=${MAIL_LOG:-/tmp/mail-standin.log}
     grep -q ' smtp.qq.com$' /etc/hosts || echo '127.0.0.1 smtp.qq.com' >> /etc/hosts
-    pgrep -f 'smtpd -n -c DebuggingServer' >/dev/null ||
-        { nohup python3 -u -W ignore -m smtpd -n -c DebuggingServer 127.0.0.1:25 >>"$MAIL_LOG" 2>&1 & sleep 1; }
+    local cert=/usr/local/share/ca-certificates/mail-standin.crt key=/etc/ssl/private/mail-standin
+    [ -f "$cert" ] || { openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=smtp.qq.com \
+        -addext subjectAltName=DNS:smtp.qq.com -keyout "$key.key" -out "$cert" 2>/dev/null
+        openssl pkcs12 -export -in "$cert" -inkey "$key.key" -out "$key.pfx" -passout pass: \
+            -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1
+        update-ca-certificates >/dev/null 2>&1; }
+    pgrep -f 'MailServer.exe' >/dev/null || {
+        dotnet build stubs/mail/MailServer.vbproj -nologo -v q >/dev/null
+        nohup mono stubs/mail/bin/Debug/net48/MailServer.exe "$key.pfx" >>"$MAIL_LOG" 2>&1 & sleep 1; }
 }
 
 case "${1:-}" in
 install)
     apt-get update -qq
-    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb x11-apps python3 fonts-wqy-zenhei >/dev/null
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libmono-sqlite4.0-cil sqlite3 gcc xvfb x11-apps openssl fonts-wqy-zenhei >/dev/null
     ;;
 test)
     dotnet build tests/tests.vbproj -nologo -v q

@@ -64,6 +64,8 @@ Module ModuleWordAndExcel
             olecomm.Fill(myDataSet)
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' If Fill failed, the DataSet holds no table, so the empty table is returned.
+            Return myDataTable
         Finally
             If ole_conn.State = ConnectionState.Open Then
                 ole_conn.Close()
@@ -72,8 +74,6 @@ Module ModuleWordAndExcel
                 myDataSet.Dispose()
             End If
         End Try
-        ' If Fill failed, the DataSet holds no table, so this line throws after the message box
-        ' has been shown.
         myDataTable = myDataSet.Tables(0)
         Return myDataTable
 
@@ -88,6 +88,8 @@ Module ModuleWordAndExcel
             olecomm.Fill(myDataSet)
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' With no table read, the combo box is left as it was.
+            Exit Sub
         Finally
             If ole_conn.State = ConnectionState.Open Then
                 ole_conn.Close()
@@ -121,21 +123,31 @@ Module ModuleWordAndExcel
             exapp = Nothing
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' A workbook or sheet that fails to open must not leave the hidden Excel running.
+            exsheet = Nothing
+            If exbook IsNot Nothing Then exbook.Close(False)
+            exbook = Nothing
+            If exapp IsNot Nothing Then exapp.Quit()
+            exapp = Nothing
         End Try
 
     End Sub
     '读取Excel指定sheet，指定单元格中的内容，返回值为string
     Public Function ReadCellInExcel(ByVal FileName As String, ByVal SheetName As String, ByVal RowNum As Integer, ByVal ColNum As Integer) As String
-        exapp = New Excel.ApplicationClass()
-        exapp.Visible = False
-        exbook = exapp.Workbooks.Open(FileName)
-        exsheet = CType(exbook.Sheets(SheetName), Excel.Worksheet)
-        ' An empty cell returns Nothing.
-        ReadCellInExcel = exsheet.Cells(RowNum, ColNum).value
-        exsheet = Nothing
-        exbook.Close()
-        exbook = Nothing
-        exapp.Quit()
-        exapp = Nothing
+        Try
+            exapp = New Excel.ApplicationClass()
+            exapp.Visible = False
+            exbook = exapp.Workbooks.Open(FileName)
+            exsheet = CType(exbook.Sheets(SheetName), Excel.Worksheet)
+            ' An empty cell returns Nothing.
+            ReadCellInExcel = exsheet.Cells(RowNum, ColNum).value
+        Finally
+            ' Excel is closed whether or not the read succeeded; a failure still reaches the caller.
+            exsheet = Nothing
+            If exbook IsNot Nothing Then exbook.Close()
+            exbook = Nothing
+            If exapp IsNot Nothing Then exapp.Quit()
+            exapp = Nothing
+        End Try
     End Function
 End Module

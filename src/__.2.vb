@@ -180,12 +180,13 @@ Partial Public Class 设备估重
     End Sub
 
     ''' <summary>
-    ''' This removes only the list-box entry. The detail tables and the per-kind counts in dt设备基本信息
-    ''' keep the item, and the list is not re-summed here.
+    ''' This removes only the list-box entry and sums the list again. The detail tables and the
+    ''' per-kind counts in dt设备基本信息 keep the item.
     ''' </summary>
     Private Sub ButtonDelListBoxJieGuoItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If ListBoxJieGuo.SelectedIndex <> -1 Then
             ListBoxJieGuo.Items.RemoveAt(ListBoxJieGuo.SelectedIndex)
+            ListboxJieGuoQiuHe()
         Else
             MsgBox("选中删除项！")
         End If

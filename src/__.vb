@@ -90,7 +90,13 @@ Public Class 推荐
         message.Priority = MailPriority.Normal
 
         Dim smtp As New SmtpClient("smtp.qq.com")
+        smtp.EnableSsl = True
         smtp.Credentials = New System.Net.NetworkCredential("share.sender@mail.example", "SMTP_PASSWORD_PLACEHOLDER")
-        smtp.Send(message)
+        Try
+            smtp.Send(message)
+        Finally
+            message.Dispose()
+            smtp.Dispose()
+        End Try
     End Sub
 End Class

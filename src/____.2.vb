@@ -9,32 +9,32 @@ Public Class 法兰质量
             ' Fields are checked in form order. The first bad one names its letter and exits,
             ' leaving the previous result in place.
             If IsNumeric(TextBoxFaLanPanWaiJing.Text) = True Then
-                fWaiJingO = Val(TextBoxFaLanPanWaiJing.Text)
+                fWaiJingO = CDbl(TextBoxFaLanPanWaiJing.Text)
             Else
                 MsgBox("请检查数据O合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanPanHouDu.Text) = True Then
-                fHouDuQ = Val(TextBoxFaLanPanHouDu.Text)
+                fHouDuQ = CDbl(TextBoxFaLanPanHouDu.Text)
             Else
                 MsgBox("请检查数据Q合法性")
                 Exit Sub
             End If
 
             If IsNumeric(TextBoxTuTaiWaiJing.Text) = True Then
-                fTuTaiWaiJingK = Val(TextBoxTuTaiWaiJing.Text)
+                fTuTaiWaiJingK = CDbl(TextBoxTuTaiWaiJing.Text)
             Else
                 MsgBox("请检查数据K合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxTuTaiGaoDu.Text) = True Then
-                fTuTaiGaoDuf = Val(TextBoxTuTaiGaoDu.Text)
+                fTuTaiGaoDuf = CDbl(TextBoxTuTaiGaoDu.Text)
             Else
                 MsgBox("请检查数据f合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanJingDaDuanWaiJing.Text) = True Then
-                fTuTaiWaiJingXiao1X1 = Val(TextBoxFaLanJingDaDuanWaiJing.Text)
+                fTuTaiWaiJingXiao1X1 = CDbl(TextBoxFaLanJingDaDuanWaiJing.Text)
             Else
                 MsgBox("请检查数据X1合法性")
                 Exit Sub
@@ -42,45 +42,45 @@ Public Class 法兰质量
             If IsNumeric(TextBoxFaLanJingXiaoDuanWaiJing.Text) = True Then
                 ' X2 is kept in fLuoShuanWeiZhi and is also used as the straight-section diameter
                 ' below.
-                fLuoShuanWeiZhi = Val(TextBoxFaLanJingXiaoDuanWaiJing.Text)
+                fLuoShuanWeiZhi = CDbl(TextBoxFaLanJingXiaoDuanWaiJing.Text)
             Else
                 MsgBox("请检查数据X2合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanGaoDu.Text) = True Then
-                fEachGaoDuY = Val(TextBoxFaLanGaoDu.Text)
+                fEachGaoDuY = CDbl(TextBoxFaLanGaoDu.Text)
             Else
                 MsgBox("请检查数据Y合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanZhiDuanChangDu.Text) = True Then
-                fZhiDuanl = Val(TextBoxFaLanZhiDuanChangDu.Text)
+                fZhiDuanl = CDbl(TextBoxFaLanZhiDuanChangDu.Text)
             Else
                 MsgBox("请检查数据l合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanNeiJing.Text) = True Then
-                fNeiJingB = Val(TextBoxFaLanNeiJing.Text)
+                fNeiJingB = CDbl(TextBoxFaLanNeiJing.Text)
             Else
                 MsgBox("请检查数据B合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxLuoShuanKongZhiJing.Text) = True Then
-                fLuoShuanZhiJingh = Val(TextBoxLuoShuanKongZhiJing.Text)
+                fLuoShuanZhiJingh = CDbl(TextBoxLuoShuanKongZhiJing.Text)
             Else
                 MsgBox("请检查数据h合法性")
                 Exit Sub
             End If
 
             If IsNumeric(TextBoxLuoShuanKongShu.Text) = True Then
-                fLuoShuanKongShun = Val(TextBoxLuoShuanKongShu.Text)
+                fLuoShuanKongShun = CDbl(TextBoxLuoShuanKongShu.Text)
             Else
                 MsgBox("请检查数据n合法性")
                 Exit Sub
             End If
 
             If IsNumeric(TextBoxJinShuMiDu.Text) = True Then
-                fMiDuP = Val(TextBoxJinShuMiDu.Text)
+                fMiDuP = CDbl(TextBoxJinShuMiDu.Text)
             Else
                 MsgBox("请检查数据ρ合法性")
                 Exit Sub

@@ -1,13 +1,13 @@
 Public Class 厚壁管质量
     Private Sub ButtonFaLanZhiLiang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFaLanZhiLiang.Click
         Dim d1, d2, d3, d, h, h1, h2, V, V1, V2, V3, M, p As Double
-        If IsNumeric(TextBoxNeiJing1.Text) Then d1 = Val(TextBoxNeiJing1.Text) Else MsgBox("请检查数据d1合法性") : Exit Sub
-        If IsNumeric(TextBoxXiaoDuanWaiJing1.Text) Then d2 = Val(TextBoxXiaoDuanWaiJing1.Text) Else MsgBox("请检查数据d2合法性") : Exit Sub
-        If IsNumeric(TextBoxDaDuanWaiJing1.Text) Then d3 = Val(TextBoxDaDuanWaiJing1.Text) Else MsgBox("请检查数据d3合法性") : Exit Sub
-        If IsNumeric(TextBoxXiaoDuanZhiDuanChangDu1.Text) Then h1 = Val(TextBoxXiaoDuanZhiDuanChangDu1.Text) Else MsgBox("请检查数据l1合法性") : Exit Sub
-        If IsNumeric(TextBoxZuiDuanChangDu1.Text) Then h2 = Val(TextBoxZuiDuanChangDu1.Text) Else MsgBox("请检查数据l2合法性") : Exit Sub
-        If IsNumeric(TextBoxZongChangDu1.Text) Then h = Val(TextBoxZongChangDu1.Text) Else MsgBox("请检查数据l合法性") : Exit Sub
-        If IsNumeric(TextBoxJinShuMiDu1.Text) Then p = Val(TextBoxJinShuMiDu1.Text) Else MsgBox("请检查数据ρ合法性") : Exit Sub
+        If IsNumeric(TextBoxNeiJing1.Text) Then d1 = CDbl(TextBoxNeiJing1.Text) Else MsgBox("请检查数据d1合法性") : Exit Sub
+        If IsNumeric(TextBoxXiaoDuanWaiJing1.Text) Then d2 = CDbl(TextBoxXiaoDuanWaiJing1.Text) Else MsgBox("请检查数据d2合法性") : Exit Sub
+        If IsNumeric(TextBoxDaDuanWaiJing1.Text) Then d3 = CDbl(TextBoxDaDuanWaiJing1.Text) Else MsgBox("请检查数据d3合法性") : Exit Sub
+        If IsNumeric(TextBoxXiaoDuanZhiDuanChangDu1.Text) Then h1 = CDbl(TextBoxXiaoDuanZhiDuanChangDu1.Text) Else MsgBox("请检查数据l1合法性") : Exit Sub
+        If IsNumeric(TextBoxZuiDuanChangDu1.Text) Then h2 = CDbl(TextBoxZuiDuanChangDu1.Text) Else MsgBox("请检查数据l2合法性") : Exit Sub
+        If IsNumeric(TextBoxZongChangDu1.Text) Then h = CDbl(TextBoxZongChangDu1.Text) Else MsgBox("请检查数据l合法性") : Exit Sub
+        If IsNumeric(TextBoxJinShuMiDu1.Text) Then p = CDbl(TextBoxJinShuMiDu1.Text) Else MsgBox("请检查数据ρ合法性") : Exit Sub
         ' The large-end length is what remains of the total length after l1 and l2.
         d = h - h1 - h2
         V2 = Vyuanzhu(d2, h1)
@@ -18,7 +18,7 @@ Public Class 厚壁管质量
         ' Volumes are in mm³, and 1e-9 turns them into m³, so density in kg/m³ gives kg: 1,000,000
         ' mm³ at 7850 gives 7.85.
         M = (V2 + V1 + V3 - V) * 0.000000001 * p
-        M = Format(M, ".##")
+        M = Format(M, "0.##")
         TextBoxHouBiGuanZhiLiang1.Text = Str(M)
     End Sub
     Private Sub ButtonClipboard1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClipboard1.Click

@@ -139,7 +139,9 @@ Partial Public Class 立式容器设计
             delta0 = Format(delta0, ".##")
             ModuleIni.Writeini("筒体数据", "计算厚度", Str(delta0), RecFilePath)
 
-            delta_n = Val(ModuleIni.Getini("筒体数据", "名义厚度", "", RecFilePath))
+            ' The nominal thickness is read from its box, not the record, where an earlier run's
+            ' computed value stands under the same key.
+            delta_n = Val(TextBox21TongTiMingYiHouDu.Text)
 
             C2 = Val(ModuleIni.Getini("筒体数据", "腐蚀裕量", "", RecFilePath))
 
@@ -152,9 +154,10 @@ Partial Public Class 立式容器设计
                 ' by delta0 + C2.
                 C1 = ModuleSubAndFunction.GangBanFuPianCha(ModuleIni.Getini("筒体数据", "材料", "", RecFilePath), delta0 + C2)
             End If
+            ModuleIni.Writeini("筒体数据", "钢板负偏差", Str(C1), RecFilePath)
 
-            ' Zero means no nominal thickness has been set. The computed value is stored, so later
-            ' runs keep it instead of recomputing.
+            ' Zero means no nominal thickness has been entered. The computed value is stored for
+            ' the report; later runs read the box, so they compute it again.
             If delta_n = 0 Then
                 delta_n = ModuleSubAndFunction.NormalThicknessCal(delta0, C1, C2)
                 ModuleIni.Writeini("筒体数据", "名义厚度", Str(delta_n), RecFilePath)
@@ -168,18 +171,17 @@ Partial Public Class 立式容器设计
             ' 7850 is the density of steel in kg/m³, and 10^-9 turns mm³ into m³. The diameters
             ' passed are the outer one, d + 2 * delta_n, and the inner one, d.
             W = ModuleJiHeFunction.Vkongxinyuanzhu(d + 2 * delta_n, d, L) * 7850 * 10 ^ -9
-            W = Format(W, ".##")
+            W = Format(W, "0.##")
             ModuleIni.Writeini("筒体数据", "重量", Str(W), RecFilePath)
 
-            Pt = Val(ModuleIni.Getini("主体设计参数", "试验压力", "", RecFilePath))
+            Pt = Val(TextBox10ShiYanYaLi.Text)
             Pttype = ModuleIni.Getini("主体设计参数", "压力试验类型", "", RecFilePath)
 
 
             '来判断液压和气压试验的计算
             Sigma = Val(ModuleIni.Getini("筒体数据", "常温下许用应力", "", RecFilePath))
-            ' A stored nonzero test pressure is kept as entered. Once this branch writes a value,
-            ' later runs reuse it even if the design pressure changes, unless the entry is set
-            ' back to zero.
+            ' A nonzero test pressure in its box is kept as entered. Otherwise it is derived on
+            ' every run, so it follows a change of the design pressure.
             If Pt = 0 Then
                 If Pttype = "液压试验" Then
                     ' Only the exact text "液压试验" gets the 1.25 factor. Any other test type,
@@ -297,8 +299,8 @@ Partial Public Class 立式容器设计
 
     Private Sub ToolStrip13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip13.Click
         Dim dialog As SaveFileDialog
-        ' While working on the temp file, the user is asked where to save. Otherwise the temp file
-        ' is copied over the current path.
+        ' While working on the temp file, the user is asked where to save. Otherwise the edits
+        ' are already in the current path.
         If RecFilePath = Application.StartupPath & "\temp\lishirongqi.rec" Then
             dialog = New SaveFileDialog
             dialog.Filter = "立式容器数据文件|*.rec"
@@ -308,7 +310,9 @@ Partial Public Class 立式容器设计
                 My.Computer.FileSystem.CopyFile(Application.StartupPath & "\temp\lishirongqi.rec", dialog.FileName, True)
             End If
         Else
-            My.Computer.FileSystem.CopyFile(Application.StartupPath & "\temp\lishirongqi.rec", RecFilePath, True)
+            ' An opened record already holds every edit; the temp copy is brought up to it, not
+            ' copied over it.
+            My.Computer.FileSystem.CopyFile(RecFilePath, Application.StartupPath & "\temp\lishirongqi.rec", True)
         End If
     End Sub
 

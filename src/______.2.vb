@@ -8,16 +8,17 @@ Public Class 分类记录求和
     '求和函数
     Public Sub ListboxQiuHe(ByVal ListBox As System.Windows.Forms.ListBox, ByVal TextBox As System.Windows.Forms.TextBox)
         Try
-            ' An empty list only brings up the message and leaves the total box as it was. After
-            ' the last item is deleted the old total still shows; only the clear buttons blank it.
+            ' An empty list brings up the message and blanks the total box, as the clear buttons
+            ' do, so no total of deleted items is left showing.
             If ListBox.Items.Count = 0 Then
                 MsgBox("没有项目可求和！")
+                TextBox.Text = ""
             Else
                 Dim sum As Double
                 For i As Integer = 0 To ListBox.Items.Count - 1
-                    ' Val reads the leading number of each item and gives 0 for text it cannot
-                    ' read, so such an item adds nothing instead of failing.
-                    sum = sum + Val(ListBox.Items(i))
+                    ' Each item is read as IsNumeric read it when it was added, thousands
+                    ' separators included, so "1,234" counts as 1234.
+                    sum = sum + CDbl(ListBox.Items(i))
                     ' The box is rewritten on every pass, so it ends up holding the full sum. Str
                     ' pads a non-negative number with a leading space, so items 12.5 and 7.5 show
                     ' as " 20".
@@ -61,7 +62,7 @@ Public Class 分类记录求和
         If ListBox1.SelectedIndex <> -1 Then
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
             ' The total is rebuilt from the remaining items, not by subtracting the removed one,
-            ' so the box matches the list unless the list has just become empty.
+            ' so the box matches the list.
             ListboxQiuHe(ListBox1, TextBoxZhongLiang1)
         Else
             MsgBox("选中删除项！")
@@ -132,8 +133,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub ButtonClear1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear1.Click
-        ' Clearing blanks the total directly, because ListboxQiuHe leaves the box untouched on an
-        ' empty list.
+        ' Clearing blanks the total directly, without ListboxQiuHe's message.
         ListBox1.Items.Clear()
         TextBoxZhongLiang1.Text = ""
     End Sub

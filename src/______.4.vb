@@ -176,9 +176,10 @@ Partial Public Class 设备估重
     '累积结果相加
     Public Sub ListboxJieGuoQiuHe()
         Try
-            ' With an empty list the previous total text is left as it was.
+            ' With an empty list the total is blanked, so no total of deleted items is left.
             If ListBoxJieGuo.Items.Count = 0 Then
                 MsgBox("没有项目可求和！")
+                TextBoxqiuhe.Text = ""
                 Exit Sub
             Else
 

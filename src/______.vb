@@ -342,7 +342,7 @@ Public Class 几何组合计算
     End Sub
     Private Sub Buttonadddanxaingjieguo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonadddanxaingjieguo2.Click
         ' Refreshes the total first so the entry uses the current lists. If both lists are empty,
-        ' qiuhejieguo returns early and the entry is built from whatever TextBoxqiuhe still holds.
+        ' qiuhejieguo blanks the total and the entry is built from 0.
         qiuhejieguo()
         Try
             ' Produces value/remark×f5×f6. For example, a total of 10 with f5 = 7.85 and f6 = 1
@@ -358,10 +358,10 @@ Public Class 几何组合计算
         Dim fuhe As Double
         Try
             Dim i As Int32
-            ' Returns before touching TextBoxqiuhe when both lists are empty, so the box keeps its
-            ' previous total.
+            ' With both lists empty the total is blanked, so no total of removed items is left.
             If ListBoxzheng.Items.Count = 0 And ListBoxfu.Items.Count = 0 Then
                 MsgBox("没有项目可求和！")
+                TextBoxqiuhe.Text = ""
                 Exit Sub
             End If
             If ListBoxzheng.Items.Count <> 0 Then
@@ -422,10 +422,10 @@ Public Class 几何组合计算
         End Try
     End Sub
     Private Sub Buttondelzheng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttondelzheng.Click
-        ' Removing an item does not recompute TextBoxqiuhe. The total changes only on the next
-        ' add.
+        ' The total is worked out again from the items left.
         If ListBoxzheng.SelectedIndex <> -1 Then
             ListBoxzheng.Items.RemoveAt(ListBoxzheng.SelectedIndex)
+            qiuhejieguo()
         Else
             MsgBox("选中删除项！")
         End If
@@ -433,6 +433,7 @@ Public Class 几何组合计算
     Private Sub Buttondelfu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttondelfu.Click
         If ListBoxfu.SelectedIndex <> -1 Then
             ListBoxfu.Items.RemoveAt(ListBoxfu.SelectedIndex)
+            qiuhejieguo()
         Else
             MsgBox("选中删除项！")
         End If
@@ -556,10 +557,12 @@ Public Class 几何组合计算
     End Sub
     Private Sub Buttonclearzheng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonclearzheng.Click
         ListBoxzheng.Items.Clear()
+        qiuhejieguo()
     End Sub
     Private Sub Buttonclearfu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonclearfu.Click
 
         ListBoxfu.Items.Clear()
+        qiuhejieguo()
     End Sub
     Private Sub TextBoxqiuhe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxqiuhe.Click
         TextBoxqiuhe.SelectAll()

@@ -83,13 +83,13 @@ Public Class 汽包人孔盖厚度计算
                 MsgBox("请选择类型！")
             Case 0
                 If IsNumeric(TextBoxDianPianWaiJing1.Text) Then
-                    YJWJ = Val(TextBoxDianPianWaiJing1.Text)
+                    YJWJ = CDbl(TextBoxDianPianWaiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianNeiJing1.Text) Then
-                    YJNJ = Val(TextBoxDianPianNeiJing1.Text)
+                    YJNJ = CDbl(TextBoxDianPianNeiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
@@ -137,25 +137,25 @@ Public Class 汽包人孔盖厚度计算
                 End If
             Case 1
                 If IsNumeric(TextBoxDianPianWaiJing1.Text) Then
-                    YJWJ = Val(TextBoxDianPianWaiJing1.Text)
+                    YJWJ = CDbl(TextBoxDianPianWaiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianNeiJing1.Text) Then
-                    YJNJ = Val(TextBoxDianPianNeiJing1.Text)
+                    YJNJ = CDbl(TextBoxDianPianNeiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianWaiJing2.Text) Then
-                    YJWJ2 = Val(TextBoxDianPianWaiJing2.Text)
+                    YJWJ2 = CDbl(TextBoxDianPianWaiJing2.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianNeiJing2.Text) Then
-                    YJNJ2 = Val(TextBoxDianPianNeiJing2.Text)
+                    YJNJ2 = CDbl(TextBoxDianPianNeiJing2.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
@@ -187,6 +187,12 @@ Public Class 汽包人孔盖厚度计算
                 End If
                 'b/a
                 hd = ND2 / ND1
+                ' k1 is given only for b/a from 0.5 to 1, so axes outside that range, or swapped, are
+                ' refused.
+                If hd < 0.5 Or hd > 1 Then
+                    MsgBox("长径和短径数据有误！")
+                    Exit Sub
+                End If
                 '--------------k1
                 If hd = 1 Then k1 = 1
                 ' k1 is 1.00 at hd = 1, 1.15 at 0.75 and 1.30 at 0.5. The open ranges hand ChaZhi
@@ -252,13 +258,13 @@ Public Class 汽包人孔盖厚度计算
                 MsgBox("请选择类型！")
             Case 0
                 If IsNumeric(TextBoxDianPianWaiJing1.Text) Then
-                    YJWJ = Val(TextBoxDianPianWaiJing1.Text)
+                    YJWJ = CDbl(TextBoxDianPianWaiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianNeiJing1.Text) Then
-                    YJNJ = Val(TextBoxDianPianNeiJing1.Text)
+                    YJNJ = CDbl(TextBoxDianPianNeiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
@@ -347,31 +353,35 @@ Public Class 汽包人孔盖厚度计算
                 End Try
             Case 1
                 If IsNumeric(TextBoxDianPianWaiJing1.Text) Then
-                    YJWJ = Val(TextBoxDianPianWaiJing1.Text)
+                    YJWJ = CDbl(TextBoxDianPianWaiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianNeiJing1.Text) Then
-                    YJNJ = Val(TextBoxDianPianNeiJing1.Text)
+                    YJNJ = CDbl(TextBoxDianPianNeiJing1.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianWaiJing2.Text) Then
-                    YJWJ2 = Val(TextBoxDianPianWaiJing2.Text)
+                    YJWJ2 = CDbl(TextBoxDianPianWaiJing2.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 If IsNumeric(TextBoxDianPianNeiJing2.Text) Then
-                    YJNJ2 = Val(TextBoxDianPianNeiJing2.Text)
+                    YJNJ2 = CDbl(TextBoxDianPianNeiJing2.Text)
                 Else
                     MsgBox("请检查数据n合法性")
                     Exit Sub
                 End If
                 'bb**********************************************************************************************************
                 Br = (YJWJ - YJNJ) / 2
+                If Br < 0 Then
+                    MsgBox("内径和外径数据有误！")
+                    Exit Sub
+                End If
                 HoudZS = Br
                 ND = HoudZS / 2
                 If ND <= 6.4 Then
@@ -389,6 +399,12 @@ Public Class 汽包人孔盖厚度计算
                 End If
                 'b/a
                 hd = ND2 / ND1
+                ' k1 is given only for b/a from 0.5 to 1, so axes outside that range, or swapped, are
+                ' refused.
+                If hd < 0.5 Or hd > 1 Then
+                    MsgBox("长径和短径数据有误！")
+                    Exit Sub
+                End If
                 '--------------k1
                 If hd = 1 Then k1 = 1
                 If hd < 1 And hd > 0.75 Then

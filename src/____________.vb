@@ -134,7 +134,9 @@ Partial Public Class 内压筒体壁厚计算
          '求得钢板负偏差
          '=================
 
-         MingYiHouduOfTheCylinder = Val(Getini("筒体数据", "名义厚度", "", RecFilePath))
+         ' The nominal thickness is read from its box, not the record, where an earlier run's
+         ' computed value stands under the same key.
+         MingYiHouduOfTheCylinder = Val(TextBox21TongTiMingYiHouDu.Text)
          BiHuShuYu = Val(Getini("筒体数据", "腐蚀裕量", "", RecFilePath))
          ' The "T" flag forces a zero negative deviation and skips the material lookup.
          If Getini("筒体数据", "指定钢板负偏差为0", "", RecFilePath) = "T" Then
@@ -151,8 +153,8 @@ Partial Public Class 内压筒体壁厚计算
          '=================
 
          If MingYiHouduOfTheCylinder = 0 Then
-            ' The nominal thickness is computed only when the file holds 0 or nothing. A
-            ' user-entered nominal is kept, and the stress checks below run against it.
+            ' The nominal thickness is computed only when its box is empty or 0. A user-entered
+            ' nominal is kept, and the stress checks below run against it.
             MingYiHouduOfTheCylinder = NormalThicknessCal(JisuanHouduOfTheCylinder, GangBanFuPianChaOfTheCylinder, BiHuShuYu)
             Writeini("筒体数据", "名义厚度", Str(MingYiHouduOfTheCylinder), RecFilePath)
          End If
@@ -175,19 +177,19 @@ Partial Public Class 内压筒体壁厚计算
          ' kg per cubic metre, so the weight is in kg when diameter and length are in mm. The
          ' first argument is the outer diameter, e.g. DN 1000 with nominal 10 gives 1020.
          TongTiZhongliang = (Vkongxinyuanzhu(GongChengZhiJing + 2 * MingYiHouduOfTheCylinder, GongChengZhiJing, TongtiChangdu) * 7850) * (10 ^ -9)
-         TongTiZhongliang = Format(TongTiZhongliang, ".##")
+         TongTiZhongliang = Format(TongTiZhongliang, "0.##")
          Writeini("筒体数据", "重量", Str(TongTiZhongliang), RecFilePath)
 
          '==========================
          '求得试验压力
          '==========================
 
-         ShiYanYaLi = Val(Getini("主体设计参数", "试验压力", "", RecFilePath))
+         ShiYanYaLi = Val(TextBox10ShiYanYaLi.Text)
          ShiYanYaLiFangShi = Getini("主体设计参数", "压力试验类型", "", RecFilePath)
          ChangWuXuYongYingLi = Val(Getini("筒体数据", "常温下许用应力", "", RecFilePath))
 
-         ' The test pressure is derived only when the file holds 0 or nothing. An entered value is
-         ' used as is.
+         ' The test pressure is derived only when its box is empty or 0, so a derived one follows
+         ' each change of pressure or stress. An entered value is used as is.
          If ShiYanYaLi = 0 Then
             If ShiYanYaLiFangShi = "液压试验" Then
                ' The test pressure is 1.25 (hydraulic) or 1.15 times the design pressure, scaled
@@ -413,7 +415,9 @@ Partial Public Class 内压筒体壁厚计算
             My.Computer.FileSystem.CopyFile(Application.StartupPath & "\temp\lishirongqi.rec", savefile.FileName, True)
          End If
       Else
-         My.Computer.FileSystem.CopyFile(Application.StartupPath & "\temp\lishirongqi.rec", RecFilePath, True)
+         ' An opened record already holds every edit; the temp copy is brought up to it, not
+         ' copied over it.
+         My.Computer.FileSystem.CopyFile(RecFilePath, Application.StartupPath & "\temp\lishirongqi.rec", True)
       End If
    End Sub
 

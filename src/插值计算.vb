@@ -4,11 +4,11 @@ Public Class 插值计算
         Dim x1, y1, x2, y2, x As Double
         If IsNumeric(TextBoxX1.Text) And IsNumeric(TextBoxY1.Text) And IsNumeric(TextBoxX2.Text) _
                And IsNumeric(TextBoxY2.Text) And IsNumeric(TextBoxX.Text) Then
-            x1 = Val(TextBoxX1.Text)
-            y1 = Val(TextBoxY1.Text)
-            x2 = Val(TextBoxX2.Text)
-            y2 = Val(TextBoxY2.Text)
-            x = Val(TextBoxX.Text)
+            x1 = CDbl(TextBoxX1.Text)
+            y1 = CDbl(TextBoxY1.Text)
+            x2 = CDbl(TextBoxX2.Text)
+            y2 = CDbl(TextBoxY2.Text)
+            x = CDbl(TextBoxX.Text)
         Else
             MsgBox("请检查数据合法性！")
             Exit Sub

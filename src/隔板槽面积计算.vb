@@ -20,9 +20,9 @@ Public Class 隔板槽面积计算
             Exit Sub
         End If
         If IsNumeric(TextBoxNPie1.Text) And IsNumeric(TextBoxS.Text) And IsNumeric(TextBoxSn.Text) Then
-            n1 = Val(TextBoxNPie1.Text)
-            S = Val(TextBoxS.Text)
-            Sn = Val(TextBoxSn.Text)
+            n1 = CDbl(TextBoxNPie1.Text)
+            S = CDbl(TextBoxS.Text)
+            Sn = CDbl(TextBoxSn.Text)
         Else
             MsgBox("请检查数据合法性！")
             Exit Sub
@@ -37,8 +37,8 @@ Public Class 隔板槽面积计算
         Ad = n1 * p * Sn
         If ComboBoxBuJu.SelectedIndex >= 4 Then
             If IsNumeric(TextBoxNPie2.Text) And IsNumeric(TextBoxSnPie.Text) Then
-                n2 = Val(TextBoxNPie2.Text)
-                SnPie = Val(TextBoxSnPie.Text)
+                n2 = CDbl(TextBoxNPie2.Text)
+                SnPie = CDbl(TextBoxSnPie.Text)
             Else
                 MsgBox("请检查数据合法性！")
                 Exit Sub

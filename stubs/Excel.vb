@@ -32,7 +32,7 @@ Namespace Microsoft.Office.Interop.Excel
         Public Sub Save()
         End Sub
 
-        Public Sub Close()
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 

@@ -127,6 +127,12 @@ Public Class DataJobTests
         Assert.Contains("人孔盖材料：16Mn", Report())
         Assert.Contains("设计温度下许用应力 〔σ〕t (MPa)：152.8", Report())
         Assert.Contains("结论：合格", Report())
+        ' An elliptical cover whose short axis is entered first has b/a above 1, for which k1 has
+        ' no value.
+        form.ComboBoxLeiXing.SelectedIndex = 1
+        form.TextBoxDianPianWaiJing2.Text = "600" : form.TextBoxDianPianNeiJing2.Text = "560"
+        Assert.Equal({"长径和短径数据有误！"}, Caught(AddressOf form.ButtonCal.PerformClick))
+        Assert.Equal({"长径和短径数据有误！"}, Caught(AddressOf form.ButtonCalSheet.PerformClick))
         form.TextBoxDianPianNeiJing1.Text = "四六零"
         Assert.Equal({"请检查数据n合法性"}, Caught(AddressOf form.ButtonCal.PerformClick))
     End Sub
@@ -152,6 +158,19 @@ Public Class DataJobTests
         Assert.Contains("计算厚度 δ = Pc·Di/(2〔σ〕tφ - Pc) (mm)：5.57", Report())
         Assert.Contains("材料：16MnR  板材", Report())
         Assert.Contains("钢板负偏差 C1 (mm)：.3", Report())
+        ' A second run at 4 MPa works the nominal thickness and the test pressure out again.
+        form.TextBox10SheJiYaLi.Text = "4"
+        form.ToolStrip32.PerformClick()
+        Assert.Equal("18", Getini("筒体数据", "名义厚度", "", record))
+        Assert.Equal("5", Getini("主体设计参数", "试验压力", "", record))
+        ' With a record opened (as 打开 sets it), an edit goes to that file and saving keeps it.
+        Dim openedRecord As String = Path.Combine(Folder, "temp", "opened.rec")
+        File.Copy(record, openedRecord, True)
+        form.GetType().GetField("RecFilePath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, openedRecord)
+        form.TextBox21FuShiYuLiang.Text = "3"
+        form.ToolStrip22.PerformClick()
+        Assert.Equal("3", Getini("筒体数据", "腐蚀裕量", "", openedRecord))
+        form.GetType().GetField("RecFilePath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, record)
         form.RadioButton21DuanJian.Checked = True
         Assert.Equal("锻件", Getini("筒体数据", "材料类型", "", record))
         Assert.Contains("15CrMo", form.ComboBox21CaiLiao.Items.Cast(Of Object).Select(Function(item) CStr(item)))

@@ -66,6 +66,9 @@ Public Class MassAndLookUpTests
         ' By hand: small end π/4·100²·100, taper π·50/3·(50²+60²+50·60), large end π/4·120²·150,
         ' less the bore π/4·50²·300: 2369283 mm³, ×7850e-9 gives 18.6 kg.
         Assert.Equal(" 18.6", form.TextBoxHouBiGuanZhiLiang1.Text)
+        form.TextBoxJinShuMiDu1.Text = "0"
+        form.ButtonFaLanZhiLiang.PerformClick()
+        Assert.Equal(" 0", form.TextBoxHouBiGuanZhiLiang1.Text)
         form.TextBoxZongChangDu1.Text = ""
         Assert.Equal({"请检查数据l合法性"}, Caught(AddressOf form.ButtonFaLanZhiLiang.PerformClick))
     End Sub
@@ -79,12 +82,15 @@ Public Class MassAndLookUpTests
         Raise(form.TextBoxZhiliang3, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal({"12.5", "7.5"}, form.ListBox3.Items.Cast(Of String))
         Assert.Equal(" 20", form.TextBoxZhongLiang3.Text)
+        form.TextBoxZhiliang3.Text = "1,000"
+        Raise(form.TextBoxZhiliang3, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal(" 1020", form.TextBoxZhongLiang3.Text)
         Assert.Equal("", form.TextBoxZhongLiang2.Text)
         form.TextBoxZhiliang3.Text = "x"
         Assert.Equal({"请检查数据正确性！"}, Caught(Sub() Raise(form.TextBoxZhiliang3, "OnKeyDown", New KeyEventArgs(Keys.Enter))))
         form.ListBox3.SelectedIndex = 0
         form.ButtonDel3.PerformClick()
-        Assert.Equal(" 7.5", form.TextBoxZhongLiang3.Text)
+        Assert.Equal(" 1007.5", form.TextBoxZhongLiang3.Text)
     End Sub
 
     <Fact>

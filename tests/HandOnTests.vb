@@ -1,9 +1,9 @@
 Imports System.IO
 
 ''' <summary>
-''' The jobs that hand their result to another program: the mail server (stand-in: smtpd's
-''' DebuggingServer, whose log run.sh names in MAIL_LOG), the calculator (xcalc), the browser, and
-''' the forum notice.
+''' The jobs that hand their result to another program: the mail server (stand-in: stubs/mail,
+''' whose log run.sh names in MAIL_LOG), the calculator (xcalc), the browser, and the forum
+''' notice.
 ''' </summary>
 Public Class HandOnTests
     Private Shared Function Mail() As String
@@ -28,7 +28,7 @@ Public Class HandOnTests
         Assert.Contains("friend.two@mail.example", mails(1))
         ' The copy address goes only to the server, as Bcc: never into the mail's headers.
         Assert.All(mails, Sub(text) Assert.DoesNotContain("copy@mail.example", text))
-        Dim body As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(mails(0).Split(ControlChars.Lf).SkipWhile(Function(line) line <> "b''").Skip(1).TakeWhile(Function(line) line.StartsWith("b'")).Select(Function(line) line.Substring(2, line.Length - 3)))))
+        Dim body As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(mails(0).Split(ControlChars.Lf).Skip(1).SkipWhile(Function(line) line <> "").Skip(1).TakeWhile(Function(line) line <> "" AndAlso Not line.StartsWith("---")))))
         Assert.Contains(Global.化工设备设计助手.My.Resources.Resources.推荐.Trim().Split(ControlChars.Cr)(0) & "<br />", body)
         form.TextBoxShouJianRen4.Text = "friend.two.mail.example"
         Assert.Equal({"邮件地址格式有误！"}, Caught(AddressOf form.ButtonSend.PerformClick))
@@ -45,7 +45,7 @@ Public Class HandOnTests
         Assert.Equal({"发送成功！"}, Caught(AddressOf form.ButtonSend.PerformClick))
         Dim text As String = Mail()
         Assert.Contains(subject, text)
-        Assert.Contains("b'To: share.sender@mail.example'" & vbLf & "b'Subject: " & subject, text)
+        Assert.Contains("To: share.sender@mail.example" & vbLf & "Subject: " & subject, text)
         form.TextBoxZhuTi.Text = "no address"
         form.TextBoxYouXiang.Text = "user"
         Assert.Equal({"邮件地址格式有误！"}, Caught(AddressOf form.ButtonSend.PerformClick))
