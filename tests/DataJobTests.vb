@@ -133,6 +133,13 @@ Public Class DataJobTests
         form.TextBoxDianPianWaiJing2.Text = "600" : form.TextBoxDianPianNeiJing2.Text = "560"
         Assert.Equal({"长径和短径数据有误！"}, Caught(AddressOf form.ButtonCal.PerformClick))
         Assert.Equal({"长径和短径数据有误！"}, Caught(AddressOf form.ButtonCalSheet.PerformClick))
+        ' In their order and with no nominal thickness entered, the sheet rounds the minimum up.
+        form.TextBoxDianPianWaiJing1.Text = "600" : form.TextBoxDianPianNeiJing1.Text = "560"
+        form.TextBoxDianPianWaiJing2.Text = "500" : form.TextBoxDianPianNeiJing2.Text = "460"
+        form.TextBoxMingYiHouDu.Text = ""
+        form.ButtonCalSheet.PerformClick()
+        Assert.Contains("人孔盖名义厚度 δn (mm)： 48", Report())
+        Assert.Contains("结论：合格", Report())
         form.TextBoxDianPianNeiJing1.Text = "四六零"
         Assert.Equal({"请检查数据n合法性"}, Caught(AddressOf form.ButtonCal.PerformClick))
     End Sub
