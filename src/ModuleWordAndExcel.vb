@@ -116,14 +116,11 @@ Module ModuleWordAndExcel
             ' Row and column numbers start at 1.
             exsheet.Cells(RowNum, ColNum) = (CellValue)
             exbook.Save()
-            exsheet = Nothing
-            exbook.Close()
-            exbook = Nothing
-            exapp.Quit()
-            exapp = Nothing
         Catch ex As Exception
             MsgBox(ex.ToString)
-            ' A workbook or sheet that fails to open must not leave the hidden Excel running.
+        Finally
+            ' Excel is closed after a failure too, so a workbook or sheet that fails to open does
+            ' not leave the hidden Excel running.
             exsheet = Nothing
             If exbook IsNot Nothing Then exbook.Close(False)
             exbook = Nothing

@@ -173,11 +173,12 @@ Public Class DataJobTests
         ' With a record opened (as 打开 sets it), an edit goes to that file and saving keeps it.
         Dim openedRecord As String = Path.Combine(Folder, "temp", "opened.rec")
         File.Copy(record, openedRecord, True)
-        form.GetType().GetField("RecFilePath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, openedRecord)
+        Dim recordPath = form.GetType().GetField("RecFilePath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        recordPath.SetValue(form, openedRecord)
         form.TextBox21FuShiYuLiang.Text = "3"
         form.ToolStrip22.PerformClick()
         Assert.Equal("3", Getini("筒体数据", "腐蚀裕量", "", openedRecord))
-        form.GetType().GetField("RecFilePath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, record)
+        recordPath.SetValue(form, record)
         form.RadioButton21DuanJian.Checked = True
         Assert.Equal("锻件", Getini("筒体数据", "材料类型", "", record))
         Assert.Contains("15CrMo", form.ComboBox21CaiLiao.Items.Cast(Of Object).Select(Function(item) CStr(item)))
