@@ -54,7 +54,14 @@ Public Class HandOnTests
 
     Private Shared Function Calculators() As Process()
         ' Mono names a process by the program's full path.
-        Return Process.GetProcesses().Where(Function(running) running.ProcessName.EndsWith("xcalc")).ToArray()
+        Return Process.GetProcesses().Where(Function(running)
+                                                Try
+                                                    Return running.ProcessName.EndsWith("xcalc")
+                                                Catch ended As InvalidOperationException
+                                                    ' It ended while the list was read.
+                                                    Return False
+                                                End Try
+                                            End Function).ToArray()
     End Function
 
     <Fact>
