@@ -6,92 +6,68 @@ Module ModuleJiHeFunction
     Public Const Pi = 3.1415926
     Public Function Vchangfangti(ByVal a As Double, ByVal b As Double, ByVal h As Double) As Double
         '长方体体积
-        Dim v As Double
-        v = a * b * h
-        Return v
+        Return a * b * h
     End Function
 
     Public Function Vyuanzhu(ByVal d As Double, ByVal h As Double) As Double
         '圆柱体体积
-        Dim v As Double
-        v = Pi * ((0.5 * d) ^ 2) * h
-        Return v
+        Return Pi * ((0.5 * d) ^ 2) * h
     End Function
 
     Public Function Vkongxinyuanzhu(ByVal d2 As Double, ByVal d1 As Double, ByVal h As Double) As Double
         '空心圆柱体体积
-        Dim v As Double
-        v = Pi * ((0.5 * d2) ^ 2 - (0.5 * d1) ^ 2) * h
-        Return v
+        Return Pi * ((0.5 * d2) ^ 2 - (0.5 * d1) ^ 2) * h
     End Function
 
     Public Function Vyuantai(ByVal d2 As Double, ByVal d1 As Double, ByVal h As Double) As Double
         '圆台体积
-        Dim v As Double
         ' Frustum volume pi*h*(R^2+r^2+R*r)/3 with radii d/2. For example, d2=2, d1=0 and h=3 give
         ' pi, the cone case.
-        v = Pi * h * ((d2 / 2) ^ 2 + (d1 / 2) ^ 2 + (d2 * d1 / 4)) / 3
-        Return v
+        Return Pi * h * ((d2 / 2) ^ 2 + (d1 / 2) ^ 2 + (d2 * d1 / 4)) / 3
     End Function
 
     Public Function Vqiu(ByVal d1 As Double) As Double
         '球体积
-        Dim v As Double
-        v = 4 / 3 * Pi * (d1 / 2) ^ 3
-        Return v
+        Return 4 / 3 * Pi * (d1 / 2) ^ 3
     End Function
 
     Public Function Vtuoqiu(ByVal d1 As Double) As Double
         '椭球体积
-        Dim v As Double
         ' The semi-axes are d1/2, d1/2 and d1/4, so the depth is half the radius. For example,
         ' d1=4 gives 4/3*pi*4*1, about 16.76.
-        v = 4 / 3 * Pi * ((d1 / 2) ^ 2) * (d1 / 4)
-        Return v
+        Return 4 / 3 * Pi * ((d1 / 2) ^ 2) * (d1 / 4)
     End Function
 
     Public Function Schangfangti(ByVal a As Double, ByVal b As Double) As Double
         '长方体表面积
-        Dim s As Double
-        s = a * b
-        Return s
+        Return a * b
     End Function
 
     Public Function Syuan(ByVal d As Double) As Double
         '圆表面积
-        Dim s As Double
-        s = Pi * ((d / 2) ^ 2)
-        Return s
+        Return Pi * ((d / 2) ^ 2)
     End Function
 
     Public Function Syuanzhucemianji(ByVal d As Double, ByVal h As Double) As Double
         '圆柱筒面积
-        Dim S As Double
-        S = Pi * d * h
-        Return S
+        Return Pi * d * h
     End Function
 
     Public Function Syuantaicemianji(ByVal d2 As Double, ByVal d1 As Double, ByVal h As Double) As Double
         '圆台筒面积
-        Dim S As Double
         ' With h as the slant length, this is the lateral area pi*(R+r)*h.
-        S = Pi * (d2 / 2 + d1 / 2) * h
-        Return S
+        Return Pi * (d2 / 2 + d1 / 2) * h
     End Function
 
     Public Function Sqiubiaomianji(ByVal d As Double) As Double
         '球表面积
-        Dim S As Double
-        S = 4 * Pi * ((d / 2) ^ 2)
-        Return S
+        Return 4 * Pi * ((d / 2) ^ 2)
     End Function
 
     Public Function Sqiuguanbiaomianji(ByVal d As Double, ByVal h As Double) As Double
         '球冠表面积
-        Dim S As Double
         ' Cap area 2*pi*R*h, where R=d/2 is the sphere radius and h the cap height.
-        S = 2 * Pi * (d / 2) * h
-        Return S
+        Return 2 * Pi * (d / 2) * h
     End Function
 
     Public Function Stuoqiu(ByVal d1 As Double) As Double
@@ -119,11 +95,10 @@ Module ModuleJiHeFunction
 
         Try
             Dim x As Double
-            Dim c, f As Integer
+            Dim f As Integer
             ' With a "/", Val reads only the text before it, so "12/5" gives 12. On an exception
             ' the message is shown and the function returns 0.
             f = InStr(str, "/")
-            c = Len(str)
             If f = 0 Then
                 x = CDbl(str)
             Else
@@ -137,12 +112,10 @@ Module ModuleJiHeFunction
     End Function
 
 
-    Public Function TuanYuanFengTouRongji(ByVal Ri As Double, ByVal h As Double, ByVal h1 As Double) As Double
+    Public Function TuoYuanFengTouRongji(ByVal Ri As Double, ByVal h As Double, ByVal h1 As Double) As Double
         '返回椭圆封头体积
-        Dim V As Double
         ' The h1 part counts as two thirds of a cylinder of radius Ri, and the h part as a full
         ' cylinder. For example, Ri=1, h1=0.5 and h=0.025 give about 1.13.
-        V = Pi * Ri ^ 2 * (2 / 3 * h1 + h)
-        Return V
+        Return Pi * Ri ^ 2 * (2 / 3 * h1 + h)
     End Function
 End Module

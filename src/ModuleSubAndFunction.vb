@@ -241,11 +241,9 @@ Module ModuleSubAndFunction
     End Function
 
     Public Function CalculatedThickness(ByVal Pc As Double, ByVal Di As Double, ByVal SigmaT As Double, ByVal Phi As Double) As Double
-        Dim Sc As Double
         ' Sc = Pc*Di/(2*SigmaT*Phi-Pc), which is positive only while Pc is below 2*SigmaT*Phi. For
         ' example, Pc=1.6, Di=1000, SigmaT=170 and Phi=0.85 give 1600/287.4, about 5.57.
-        Sc = Pc * Di / (2 * SigmaT * Phi - Pc)
-        Return Sc
+        Return Pc * Di / (2 * SigmaT * Phi - Pc)
     End Function
 
     Public Function NormalThicknessCal(ByVal CalculatedThickness, ByVal C1, ByVal C2) As Integer
@@ -315,9 +313,8 @@ Module ModuleSubAndFunction
     ''' </summary>
     Public Function returnForeStringDivedBy(ByVal str As String) As String
         Dim y As String
-        Dim c, f As Integer
+        Dim f As Integer
         f = InStr(str, "!")
-        c = Len(str)
         If f = 0 Then
             y = str
         Else

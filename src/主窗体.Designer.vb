@@ -35,7 +35,7 @@ Partial Class 主窗体
         Me.分类记录求和ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.插值计算ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.压力容器类别判断ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.化工机械词典ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.计算器ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CEDA共享网盘ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.设计数据查询ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -119,7 +119,7 @@ Partial Class 主窗体
         '
         '工具类ToolStripMenuItem
         '
-        Me.工具类ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.分类记录求和ToolStripMenuItem, Me.插值计算ToolStripMenuItem, Me.压力容器类别判断ToolStripMenuItem, Me.ToolStripMenuItem1, Me.计算器ToolStripMenuItem, Me.CEDA共享网盘ToolStripMenuItem1})
+        Me.工具类ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.分类记录求和ToolStripMenuItem, Me.插值计算ToolStripMenuItem, Me.压力容器类别判断ToolStripMenuItem, Me.化工机械词典ToolStripMenuItem, Me.计算器ToolStripMenuItem, Me.CEDA共享网盘ToolStripMenuItem1})
         Me.工具类ToolStripMenuItem.Name = "工具类ToolStripMenuItem"
         Me.工具类ToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
         Me.工具类ToolStripMenuItem.Text = "工具类"
@@ -142,11 +142,11 @@ Partial Class 主窗体
         Me.压力容器类别判断ToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.压力容器类别判断ToolStripMenuItem.Text = "压力容器类别判断"
         '
-        'ToolStripMenuItem1
+        '化工机械词典ToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(166, 22)
-        Me.ToolStripMenuItem1.Text = "化工机械词典"
+        Me.化工机械词典ToolStripMenuItem.Name = "化工机械词典ToolStripMenuItem"
+        Me.化工机械词典ToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.化工机械词典ToolStripMenuItem.Text = "化工机械词典"
         '
         '计算器ToolStripMenuItem
         '
@@ -266,7 +266,7 @@ Partial Class 主窗体
     Friend WithEvents 给我们邮件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 厚壁管质量ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 化工机械词典ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 设计数据查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JBT47032000长颈对焊法兰ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GB15098材料许用应力ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -1,5 +1,5 @@
 Public Class 主窗体
-    Private Sub mainmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 主窗体_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim WelcomeForm As New 欢迎窗体
         WelcomeForm.MdiParent = Me
         WelcomeForm.Show()
@@ -58,7 +58,6 @@ Public Class 主窗体
     End Sub
 
     Private Sub 隔板槽面积AdToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 隔板槽面积AdToolStripMenuItem.Click
-        Dim AdFrm As New 隔板槽面积计算
         隔板槽面积计算.MdiParent = Me
         隔板槽面积计算.Show()
     End Sub
@@ -74,7 +73,7 @@ Public Class 主窗体
         分类记录求和.Show()
     End Sub
 
-    Private Sub 立式容器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内压筒体封头厚度ToolStripMenuItem.Click
+    Private Sub 内压筒体封头厚度ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内压筒体封头厚度ToolStripMenuItem.Click
         内压筒体壁厚计算.MdiParent = Me
         内压筒体壁厚计算.Show()
     End Sub
@@ -155,7 +154,7 @@ Public Class 主窗体
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub 化工机械词典ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 化工机械词典ToolStripMenuItem.Click
         化工机械词典.MdiParent = Me
         化工机械词典.Show()
     End Sub

@@ -60,7 +60,7 @@ Partial Public Class 内压筒体壁厚计算
     Friend WithEvents ButtonCopyQuality As System.Windows.Forms.Button
     Friend WithEvents ButtonCopyNormalThickness As System.Windows.Forms.Button
 
-    Private Sub 立式容器设计_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 内压筒体壁厚计算_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The database file is read from the data folder under the startup path.
         accdb = New DB.OptAccess(Application.StartupPath & "\data\db.mdb", "瀱?.樑蒎鱒4貌7讱辁")

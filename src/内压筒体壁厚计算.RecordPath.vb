@@ -11,7 +11,7 @@ Partial Public Class 内压筒体壁厚计算
     ''' Runs on every text change, including each keystroke, so the saved value tracks the box as
     ''' typed.
     ''' </summary>
-    Private Sub TextBox21TongTiMingYiHouDu_TextChanged_1(sender As Object, e As EventArgs) Handles TextBox21TongTiMingYiHouDu.TextChanged
+    Private Sub TextBox21TongTiMingYiHouDu_TextChanged(sender As Object, e As EventArgs) Handles TextBox21TongTiMingYiHouDu.TextChanged
         ' Check or save failures only show a message; the form stays open.
         Try
             Dim x As String

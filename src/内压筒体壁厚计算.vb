@@ -330,7 +330,7 @@ Partial Public Class 内压筒体壁厚计算
    ''' This looks up the allowable stress at the design temperature from the two bracketing
    ''' temperature columns. Only the first matching row fills the boxes.
    ''' </summary>
-   Private Sub ComboBox21CaiLiao_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles ComboBox21CaiLiao.SelectedIndexChanged
+   Private Sub ComboBox21CaiLiao_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox21CaiLiao.SelectedIndexChanged
       Dim SheJiWenDu = Val(Getini("主体设计参数", "设计温度", "", RecFilePath))
       Dim DownWenDuYuDing, UpWenDuYuDing, str As String
       DownWenDuYuDing = GetDownTemperatureBound(SheJiWenDu)
@@ -421,7 +421,7 @@ Partial Public Class 内压筒体壁厚计算
       End If
    End Sub
 
-   Private Sub TextBox21HanJieJieTouXiShu_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles TextBox21HanJieJieTouXiShu.TextChanged
+   Private Sub TextBox21HanJieJieTouXiShu_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox21HanJieJieTouXiShu.TextChanged
       Try
          Writeini("筒体数据", "纵向焊接接头系数", CheckDataInTextBox(TextBox21HanJieJieTouXiShu), RecFilePath)
       Catch ex As Exception

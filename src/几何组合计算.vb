@@ -107,17 +107,10 @@ Public Class 几何组合计算
     Private Sub TextBoxchengzi3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi3.Click
         TextBoxchengzi3.SelectAll()
     End Sub
-    ''' <summary>
-    ''' This handler is bound to TextBoxchengzi5 despite its name. The Handles clause, not the
-    ''' method name, decides the control.
-    ''' </summary>
-    Private Sub TextBoxchengzi4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi5.Click
+    Private Sub TextBoxchengzi5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi5.Click
         TextBoxchengzi5.SelectAll()
     End Sub
-    ''' <summary>
-    ''' This handler is bound to TextBoxchengzi6, following the same rule.
-    ''' </summary>
-    Private Sub TextBoxchengzi5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi6.Click
+    Private Sub TextBoxchengzi6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi6.Click
         TextBoxchengzi6.SelectAll()
     End Sub
 
@@ -682,7 +675,7 @@ Public Class 几何组合计算
     Private Sub ComboBoxchengzi3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi3.SelectedIndexChanged
         TextBoxchengzi3.Text = ComboBoxchengzi3.SelectedItem
     End Sub
-    Private Sub TextBoxchengzi4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi4.SelectedIndexChanged
+    Private Sub ComboBoxchengzi4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi4.SelectedIndexChanged
         TextBoxchengzi4.Text = ComboBoxchengzi4.SelectedItem
     End Sub
     Private Sub ComboBoxchengzi5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxchengzi5.SelectedIndexChanged
@@ -731,10 +724,7 @@ Public Class 几何组合计算
 
     End Sub
 
-    ''' <summary>
-    ''' This is the handler bound to TextBoxchengzi4's Click.
-    ''' </summary>
-    Private Sub TextBoxchengzi4_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi4.Click
+    Private Sub TextBoxchengzi4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxchengzi4.Click
         TextBoxchengzi4.SelectAll()
     End Sub
 End Class

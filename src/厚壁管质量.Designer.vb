@@ -23,7 +23,7 @@ Partial Class 厚壁管质量
         Me.ButtonClipboard1 = New System.Windows.Forms.Button
         Me.TextBoxJinShuMiDu1 = New System.Windows.Forms.TextBox
         Me.Label11 = New System.Windows.Forms.Label
-        Me.ButtonFaLanZhiLiang = New System.Windows.Forms.Button
+        Me.ButtonHouBiGuanZhiLiang1 = New System.Windows.Forms.Button
         Me.TextBoxHouBiGuanZhiLiang1 = New System.Windows.Forms.TextBox
         Me.TextBoxZongChangDu1 = New System.Windows.Forms.TextBox
         Me.Label6 = New System.Windows.Forms.Label
@@ -69,14 +69,14 @@ Partial Class 厚壁管质量
         Me.Label11.TabIndex = 97
         Me.Label11.Text = "金属密度ρ"
         '
-        'ButtonFaLanZhiLiang
+        'ButtonHouBiGuanZhiLiang1
         '
-        Me.ButtonFaLanZhiLiang.Location = New System.Drawing.Point(28, 287)
-        Me.ButtonFaLanZhiLiang.Name = "ButtonFaLanZhiLiang"
-        Me.ButtonFaLanZhiLiang.Size = New System.Drawing.Size(90, 23)
-        Me.ButtonFaLanZhiLiang.TabIndex = 16
-        Me.ButtonFaLanZhiLiang.Text = "计算质量"
-        Me.ButtonFaLanZhiLiang.UseVisualStyleBackColor = True
+        Me.ButtonHouBiGuanZhiLiang1.Location = New System.Drawing.Point(28, 287)
+        Me.ButtonHouBiGuanZhiLiang1.Name = "ButtonHouBiGuanZhiLiang1"
+        Me.ButtonHouBiGuanZhiLiang1.Size = New System.Drawing.Size(90, 23)
+        Me.ButtonHouBiGuanZhiLiang1.TabIndex = 16
+        Me.ButtonHouBiGuanZhiLiang1.Text = "计算质量"
+        Me.ButtonHouBiGuanZhiLiang1.UseVisualStyleBackColor = True
         '
         'TextBoxHouBiGuanZhiLiang1
         '
@@ -228,7 +228,7 @@ Partial Class 厚壁管质量
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.TextBoxXiaoDuanWaiJing1)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.ButtonFaLanZhiLiang)
+        Me.Controls.Add(Me.ButtonHouBiGuanZhiLiang1)
         Me.Controls.Add(Me.TextBoxZongChangDu1)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.TextBoxDaDuanWaiJing1)
@@ -247,7 +247,7 @@ Partial Class 厚壁管质量
     Friend WithEvents ButtonClipboard1 As System.Windows.Forms.Button
     Friend WithEvents TextBoxJinShuMiDu1 As System.Windows.Forms.TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents ButtonFaLanZhiLiang As System.Windows.Forms.Button
+    Friend WithEvents ButtonHouBiGuanZhiLiang1 As System.Windows.Forms.Button
     Friend WithEvents TextBoxHouBiGuanZhiLiang1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxZongChangDu1 As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label

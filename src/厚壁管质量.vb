@@ -1,5 +1,5 @@
 Public Class 厚壁管质量
-    Private Sub ButtonFaLanZhiLiang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFaLanZhiLiang.Click
+    Private Sub ButtonHouBiGuanZhiLiang1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHouBiGuanZhiLiang1.Click
         Dim d1, d2, d3, d, h, h1, h2, V, V1, V2, V3, M, p As Double
         If IsNumeric(TextBoxNeiJing1.Text) Then d1 = CDbl(TextBoxNeiJing1.Text) Else MsgBox("请检查数据d1合法性") : Exit Sub
         If IsNumeric(TextBoxXiaoDuanWaiJing1.Text) Then d2 = CDbl(TextBoxXiaoDuanWaiJing1.Text) Else MsgBox("请检查数据d2合法性") : Exit Sub

@@ -11,7 +11,7 @@ Public Class 推荐
             Exit Sub
         End If
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSend.Click
+    Private Sub ButtonSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSend.Click
         '增加多个收件人功能
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("网络不通，请检查！")

@@ -163,14 +163,14 @@ Partial Public Class 设备估重
 
     Private Sub ButtonTuoYuanDengYu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTuoYuanDengYu.Click
         Try
-            ' The names do not match the values: this holds the outer long semi-axis, D/2 + δ.
+            ' The outer long semi-axis, D/2 + δ.
             ' With D = 1000 and δ = 10 it is 510, against an inner long semi-axis of 500.
-            Dim 内径D As Double = Val(TextBoxTuoYuanNeiJing.Text) / 2 + Val(TextBoxTuoYuanHouDu.Text)
+            Dim 外长半轴 As Double = Val(TextBoxTuoYuanNeiJing.Text) / 2 + Val(TextBoxTuoYuanHouDu.Text)
             Dim 内长半轴 As Double = Val(TextBoxTuoYuanNeiJing.Text) / 2
             Dim 直边L As Double = Val(TextBoxTuoYuanZhiBian.Text)
-            ' This holds the outer short semi-axis, D/4 + δ, which makes a 2:1 head. With D = 1000
+            ' The outer short semi-axis, D/4 + δ, which makes a 2:1 head. With D = 1000
             ' and δ = 10 it is 260, against an inner short semi-axis of 250.
-            Dim 外径D As Double = Val(TextBoxTuoYuanNeiJing.Text) / 4 + Val(TextBoxTuoYuanHouDu.Text)
+            Dim 外短半轴 As Double = Val(TextBoxTuoYuanNeiJing.Text) / 4 + Val(TextBoxTuoYuanHouDu.Text)
             Dim 内短半轴 As Double = Val(TextBoxTuoYuanNeiJing.Text) / 4
             ' Val reads only the leading number of the text and returns 0 for empty or non-numeric
             ' input. A blank box therefore gives a mass of 0 rather than an exception.
@@ -178,7 +178,7 @@ Partial Public Class 设备估重
             ' The shell volume is the outer solid minus the inner solid. The straight flange
             ' length is the same for both calls, so only the axes differ. The factor 10^-9 turns
             ' mm³ into m³, so with lengths in mm and ρ in kg/m³ the result is in kg.
-            Dim 结果 As Double = 密度ρ * (TuanYuanFengTouRongji(内径D, 直边L, 外径D) - TuanYuanFengTouRongji(内长半轴, 直边L, 内短半轴)) * 10 ^ (-9)
+            Dim 结果 As Double = 密度ρ * (TuoYuanFengTouRongji(外长半轴, 直边L, 外短半轴) - TuoYuanFengTouRongji(内长半轴, 直边L, 内短半轴)) * 10 ^ (-9)
             ' The format has no leading zero, so 0.5 shows as ".5". IsNumeric still accepts that
             ' text when the part is added.
             TextBoxTuoYuanJieGuo.Text = Format(结果, ".##")
@@ -218,17 +218,17 @@ Partial Public Class 设备估重
 
     End Sub
 
-    Private Sub ButtonQiuGuanDengYu_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQiuGuanDengYu.Click
+    Private Sub ButtonQiuGuanDengYu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQiuGuanDengYu.Click
         Try
             ' Inner D plus δ is the diameter at mid-thickness. Multiplying that surface by δ
             ' approximates the shell volume. For example, D = 1000, δ = 10 and a straight length
             ' of 25 give 1010 here and 505 − 25 = 480 for the next value.
-            Dim 内径D As Double = Val(TextBoxQiuGuanNeiJing.Text) + Val(TextBoxQiuGuanHouDu.Text)
-            Dim 内弧长 As Double = 内径D / 2 - Val(TextBoxQiuGuanZhiBian.Text)
+            Dim 中径D As Double = Val(TextBoxQiuGuanNeiJing.Text) + Val(TextBoxQiuGuanHouDu.Text)
+            Dim 冠高 As Double = 中径D / 2 - Val(TextBoxQiuGuanZhiBian.Text)
             Dim 厚度 As Double = Val(TextBoxQiuGuanHouDu.Text)
             Dim 密度 As Double = Val(TextBoxQiuGuanMiDu.Text)
             ' The factor 10^-9 turns mm³ into m³, so with mm and kg/m³ the mass comes out in kg.
-            Dim 结果 As Double = 密度 * (Sqiuguanbiaomianji(内径D, 内弧长)) * 厚度 * 10 ^ (-9)
+            Dim 结果 As Double = 密度 * (Sqiuguanbiaomianji(中径D, 冠高)) * 厚度 * 10 ^ (-9)
             TextBoxQiuGuanJieGuo.Text = Format(结果, ".##")
         Catch ex As Exception
             MsgBox(ex.ToString)

@@ -62,15 +62,15 @@ Public Class MassAndLookUpTests
         form.TextBoxNeiJing1.Text = "50" : form.TextBoxXiaoDuanWaiJing1.Text = "100" : form.TextBoxDaDuanWaiJing1.Text = "120"
         form.TextBoxXiaoDuanZhiDuanChangDu1.Text = "100" : form.TextBoxZuiDuanChangDu1.Text = "50" : form.TextBoxZongChangDu1.Text = "300"
         form.TextBoxJinShuMiDu1.Text = "7850"
-        form.ButtonFaLanZhiLiang.PerformClick()
+        form.ButtonHouBiGuanZhiLiang1.PerformClick()
         ' By hand: small end π/4·100²·100, taper π·50/3·(50²+60²+50·60), large end π/4·120²·150,
         ' less the bore π/4·50²·300: 2369283 mm³, ×7850e-9 gives 18.6 kg.
         Assert.Equal(" 18.6", form.TextBoxHouBiGuanZhiLiang1.Text)
         form.TextBoxJinShuMiDu1.Text = "0"
-        form.ButtonFaLanZhiLiang.PerformClick()
+        form.ButtonHouBiGuanZhiLiang1.PerformClick()
         Assert.Equal(" 0", form.TextBoxHouBiGuanZhiLiang1.Text)
         form.TextBoxZongChangDu1.Text = ""
-        Assert.Equal({"请检查数据l合法性"}, Caught(AddressOf form.ButtonFaLanZhiLiang.PerformClick))
+        Assert.Equal({"请检查数据l合法性"}, Caught(AddressOf form.ButtonHouBiGuanZhiLiang1.PerformClick))
     End Sub
 
     <Fact>

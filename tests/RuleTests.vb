@@ -18,7 +18,7 @@ Public Class RuleTests
         Assert.Equal(Pi * 3 * 5, Syuantaicemianji(4, 2, 5), 9)
         Assert.Equal(4 * Pi * 4, Sqiubiaomianji(4), 9)
         Assert.Equal(2 * Pi * 2 * 1, Sqiuguanbiaomianji(4, 1), 9)
-        Assert.Equal(Pi * 1.025, TuanYuanFengTouRongji(1, 0.025, 1.5), 9)
+        Assert.Equal(Pi * 1.025, TuoYuanFengTouRongji(1, 0.025, 1.5), 9)
     End Sub
 
     <Fact>
