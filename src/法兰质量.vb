@@ -4,7 +4,7 @@ Public Class 法兰质量
     Private Sub ButtonFaLanZhiLiang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFaLanZhiLiang.Click
 
         Try
-            Dim P1, V1, V2, P2, P3, P4, fWaiJingO, fHouDuQ, fTuTaiWaiJingK, fTuTaiGaoDuf, fLuoShuanKongShun, fNeiJingB, fLuoShuanZhiJingh, fTuTaiWaiJingXiao1X1, fLuoShuanWeiZhi, fEachGaoDuY As Double
+            Dim P1, V1, V2, P2, P3, P4, fWaiJingO, fHouDuQ, fTuTaiWaiJingK, fTuTaiGaoDuf, fLuoShuanKongShun, fNeiJingB, fLuoShuanZhiJingh, fFaLanJingDaDuanWaiJingX1, fFaLanJingXiaoDuanWaiJingX2, fEachGaoDuY As Double
             Dim fMiDuP, fZhiDuanl As Double
             ' Fields are checked in form order. The first bad one names its letter and exits,
             ' leaving the previous result in place.
@@ -34,15 +34,14 @@ Public Class 法兰质量
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanJingDaDuanWaiJing.Text) = True Then
-                fTuTaiWaiJingXiao1X1 = CDbl(TextBoxFaLanJingDaDuanWaiJing.Text)
+                fFaLanJingDaDuanWaiJingX1 = CDbl(TextBoxFaLanJingDaDuanWaiJing.Text)
             Else
                 MsgBox("请检查数据X1合法性")
                 Exit Sub
             End If
             If IsNumeric(TextBoxFaLanJingXiaoDuanWaiJing.Text) = True Then
-                ' X2 is kept in fLuoShuanWeiZhi and is also used as the straight-section diameter
-                ' below.
-                fLuoShuanWeiZhi = CDbl(TextBoxFaLanJingXiaoDuanWaiJing.Text)
+                ' X2 is also used as the straight-section diameter below.
+                fFaLanJingXiaoDuanWaiJingX2 = CDbl(TextBoxFaLanJingXiaoDuanWaiJing.Text)
             Else
                 MsgBox("请检查数据X2合法性")
                 Exit Sub
@@ -90,8 +89,8 @@ Public Class 法兰质量
             ' The neck taper height is what remains of Y after l and Q; e.g. Y=80, l=20, Q=30
             ' gives 30.
             P2 = fEachGaoDuY - fZhiDuanl - fHouDuQ      '法兰颈锥高度
-            V2 = Vyuantai(fTuTaiWaiJingXiao1X1, fLuoShuanWeiZhi, P2)
-            P3 = Vyuanzhu(fLuoShuanWeiZhi, fZhiDuanl)
+            V2 = Vyuantai(fFaLanJingDaDuanWaiJingX1, fFaLanJingXiaoDuanWaiJingX2, P2)
+            P3 = Vyuanzhu(fFaLanJingXiaoDuanWaiJingX2, fZhiDuanl)
             ' The bore length is Y+f, so it also passes through the raised face.
             P4 = Vyuanzhu(fNeiJingB, fEachGaoDuY + fTuTaiGaoDuf)
             Dim Pbaozhao As Double

@@ -171,27 +171,25 @@ Partial Public Class 立式容器设计
         ' or non-numeric entry.
         dSheJiWenDu = Val(ModuleIni.Getini("主体设计参数", "设计温度", "", RecFilePath))
 
-        ' The column from GetDownTemperatureBound is kept in WenDuShangXian and becomes the lower
-        ' point d下线 below, so these names run opposite to their use. Both helpers must return real
-        ' column names of GB150材料表, because they are put into the SELECT and used to index each
-        ' row.
-        Dim WenDuShangXian As String = GetDownTemperatureBound(dSheJiWenDu)
-        Dim WenDuXiaXian As String = GetUpTemperatureBound(dSheJiWenDu)
+        ' Both helpers must return real column names of GB150材料表, because they are put into the
+        ' SELECT and used to index each row.
+        Dim WenDuXiaXian As String = GetDownTemperatureBound(dSheJiWenDu)
+        Dim WenDuShangXian As String = GetUpTemperatureBound(dSheJiWenDu)
 
         ' The grade's single quotes are doubled so the name stays inside the SQL literal. The type
         ' code is gb by default, and gg or dj when the pipe or forging button is checked.
-        Dim sSql As String = "SELECT 屈服强度,T20,厚度下限,厚度上限," & WenDuShangXian & "," & WenDuXiaXian & " FROM GB150材料表 WHERE 钢号 LIKE '" & Replace(CStr(ComboBox21CaiLiao.SelectedItem), "'", "''") & "'  AND 类型 LIKE 'gb';"
-        If RadioButton21GuanCai.Checked Then sSql = "SELECT 屈服强度,T20,厚度下限,厚度上限," & WenDuShangXian & "," & WenDuXiaXian & " FROM GB150材料表 WHERE 钢号 LIKE '" & Replace(CStr(ComboBox21CaiLiao.SelectedItem), "'", "''") & "'  AND 类型 LIKE 'gg';"
-        If RadioButton21DuanJian.Checked Then sSql = "SELECT 屈服强度,T20,厚度下限,厚度上限," & WenDuShangXian & "," & WenDuXiaXian & " FROM GB150材料表 WHERE 钢号 LIKE '" & Replace(CStr(ComboBox21CaiLiao.SelectedItem), "'", "''") & "'  AND 类型 LIKE 'dj';"
+        Dim sSql As String = "SELECT 屈服强度,T20,厚度下限,厚度上限," & WenDuXiaXian & "," & WenDuShangXian & " FROM GB150材料表 WHERE 钢号 LIKE '" & Replace(CStr(ComboBox21CaiLiao.SelectedItem), "'", "''") & "'  AND 类型 LIKE 'gb';"
+        If RadioButton21GuanCai.Checked Then sSql = "SELECT 屈服强度,T20,厚度下限,厚度上限," & WenDuXiaXian & "," & WenDuShangXian & " FROM GB150材料表 WHERE 钢号 LIKE '" & Replace(CStr(ComboBox21CaiLiao.SelectedItem), "'", "''") & "'  AND 类型 LIKE 'gg';"
+        If RadioButton21DuanJian.Checked Then sSql = "SELECT 屈服强度,T20,厚度下限,厚度上限," & WenDuXiaXian & "," & WenDuShangXian & " FROM GB150材料表 WHERE 钢号 LIKE '" & Replace(CStr(ComboBox21CaiLiao.SelectedItem), "'", "''") & "'  AND 类型 LIKE 'dj';"
 
         Dim dtable As DataTable = accdb.GetDataTable(sSql)
         dtable.Columns.Add("设计温度许用应力")
         ' The first character of the column name is dropped and the rest is read as a number. For
         ' example, "T100" gives 100.
-        Dim d下线 As Double = Val(Mid(WenDuShangXian, 2, Len(WenDuShangXian)))
-        Dim d上线 As Double = Val(Mid(WenDuXiaXian, 2, Len(WenDuXiaXian)))
+        Dim d下线 As Double = Val(Mid(WenDuXiaXian, 2, Len(WenDuXiaXian)))
+        Dim d上线 As Double = Val(Mid(WenDuShangXian, 2, Len(WenDuShangXian)))
         For i As Integer = 0 To dtable.Rows.Count - 1
-            dtable.Rows(i).Item("设计温度许用应力") = ChaZhi(d下线, d上线, dtable.Rows(i).Item(WenDuShangXian), dtable.Rows(i).Item(WenDuXiaXian), dSheJiWenDu)
+            dtable.Rows(i).Item("设计温度许用应力") = ChaZhi(d下线, d上线, dtable.Rows(i).Item(WenDuXiaXian), dtable.Rows(i).Item(WenDuShangXian), dSheJiWenDu)
         Next
         ' This needs at least one matching row. Only the first row is shown, even when several
         ' thickness ranges match the grade.

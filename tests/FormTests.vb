@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs whose forms work on their own: each form is opened as its menu opens it, filled,
+''' The forms that work on their own: each form is opened as its menu opens it, filled,
 ''' and its button pressed.
 ''' </summary>
 Public Class FormTests

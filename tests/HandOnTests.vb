@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' The jobs that hand their result to another program: the mail server (stand-in: stubs/mail,
+''' The forms that hand their result to another program: the mail server (stand-in: stubs/mail,
 ''' whose log run.sh names in MAIL_LOG), the calculator (xcalc), the browser, and the forum
 ''' notice.
 ''' </summary>

@@ -1,10 +1,10 @@
 Imports System.IO
 
 ''' <summary>
-''' The jobs that read the database, the factor presets or the vessel record, and the reports they
+''' The forms that read the database, the factor presets or the vessel record, and the reports they
 ''' hand to Word (stand-in: the document is written to temp/word-document.txt).
 ''' </summary>
-Public Class DataJobTests
+Public Class DataTests
     Private Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
 
     Private Shared Function Report() As String
