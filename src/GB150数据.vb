@@ -57,15 +57,15 @@ Public Class GB150数据
                 Next
 
                 sqlw = "SELECT * FROM GB150材料表 WHERE  类型 LIKE 'gb';"
-                Dim accdbw As DataTable = accdb.GetDataTable(sqlw)
-                accdbw.Columns.RemoveAt(33)
-                accdbw.Columns.RemoveAt(32)
-                accdbw.Columns.RemoveAt(31)
-                accdbw.Columns.RemoveAt(30)
-                accdbw.Columns.RemoveAt(29)
-                accdbw.Columns.RemoveAt(28)
+                Dim dtGrid As DataTable = accdb.GetDataTable(sqlw)
+                dtGrid.Columns.RemoveAt(33)
+                dtGrid.Columns.RemoveAt(32)
+                dtGrid.Columns.RemoveAt(31)
+                dtGrid.Columns.RemoveAt(30)
+                dtGrid.Columns.RemoveAt(29)
+                dtGrid.Columns.RemoveAt(28)
 
-                DataGridView.DataSource = accdbw
+                DataGridView.DataSource = dtGrid
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -82,15 +82,15 @@ Public Class GB150数据
                 Next
 
                 sqlw = "SELECT * FROM GB150材料表 WHERE  类型 LIKE 'gg';"
-                Dim accdbw As DataTable = accdb.GetDataTable(sqlw)
-                accdbw.Columns.RemoveAt(33)
-                accdbw.Columns.RemoveAt(32)
-                accdbw.Columns.RemoveAt(31)
-                accdbw.Columns.RemoveAt(30)
-                accdbw.Columns.RemoveAt(29)
-                accdbw.Columns.RemoveAt(28)
+                Dim dtGrid As DataTable = accdb.GetDataTable(sqlw)
+                dtGrid.Columns.RemoveAt(33)
+                dtGrid.Columns.RemoveAt(32)
+                dtGrid.Columns.RemoveAt(31)
+                dtGrid.Columns.RemoveAt(30)
+                dtGrid.Columns.RemoveAt(29)
+                dtGrid.Columns.RemoveAt(28)
 
-                DataGridView.DataSource = accdbw
+                DataGridView.DataSource = dtGrid
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -107,15 +107,15 @@ Public Class GB150数据
                 Next
 
                 sqlw = "SELECT * FROM GB150材料表 WHERE  类型 LIKE 'dj';"
-                Dim accdbw As DataTable = accdb.GetDataTable(sqlw)
-                accdbw.Columns.RemoveAt(33)
-                accdbw.Columns.RemoveAt(32)
-                accdbw.Columns.RemoveAt(31)
-                accdbw.Columns.RemoveAt(30)
-                accdbw.Columns.RemoveAt(29)
-                accdbw.Columns.RemoveAt(28)
+                Dim dtGrid As DataTable = accdb.GetDataTable(sqlw)
+                dtGrid.Columns.RemoveAt(33)
+                dtGrid.Columns.RemoveAt(32)
+                dtGrid.Columns.RemoveAt(31)
+                dtGrid.Columns.RemoveAt(30)
+                dtGrid.Columns.RemoveAt(29)
+                dtGrid.Columns.RemoveAt(28)
 
-                DataGridView.DataSource = accdbw
+                DataGridView.DataSource = dtGrid
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)

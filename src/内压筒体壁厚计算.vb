@@ -98,7 +98,7 @@ Partial Public Class 内压筒体壁厚计算
    ''' </summary>
    Private Sub ToolStrip32_Click(sender As System.Object, e As System.EventArgs) Handles ToolStrip32.Click
       Dim GangBanFuPianChaOfTheCylinder, BiHuShuYu, JisuanHouduOfTheCylinder, GongChengZhiJing, YouxiaoHouduOfTheCylinder, MingYiHouduOfTheCylinder, TongtiChangdu, TongTiZhongliang As Double
-      Dim YeZhuJingYaLi, JiSuanYaLi, SheJiWenDuXuYongYingLi, ChangWuXuYongYingLi, HanJieJieTouXiShu As Double
+      Dim SheJiYaLi, JiSuanYaLi, SheJiWenDuXuYongYingLi, ChangWuXuYongYingLi, HanJieJieTouXiShu As Double
       Dim ShiYanYaLi, ShiYanYaLiXiaShiYanYaLiJiSuanYingLi, ShiYanWenDuXiaQuFuDian As Double
       Dim ZuidaYunxuGongzuoYali, SheJiWenDuXiaJisuanYingli As Double
       Dim ShiYanYaLiFangShi As String
@@ -109,9 +109,9 @@ Partial Public Class 内压筒体壁厚计算
          '求得计算压力
          '================
 
-         YeZhuJingYaLi = Val(Getini("主体设计参数", "设计压力", "", RecFilePath))
+         SheJiYaLi = Val(Getini("主体设计参数", "设计压力", "", RecFilePath))
          JiSuanYaLi = Val(Getini("筒体数据", "液柱静压力", "", RecFilePath))
-         JiSuanYaLi = CalculationPressure(YeZhuJingYaLi, JiSuanYaLi)
+         JiSuanYaLi = CalculationPressure(SheJiYaLi, JiSuanYaLi)
          ' Format returns a string, and assigning it back to a Double rounds the stored value,
          ' e.g. 1.23456 becomes 1.23. Later steps use this rounded figure, not the raw one.
          JiSuanYaLi = Format(JiSuanYaLi, ".##")
@@ -196,9 +196,9 @@ Partial Public Class 内压筒体壁厚计算
                ' by the ratio of the room-temperature to the design-temperature allowable. E.g.
                ' 1.25 × 1.0 × 170 / 150 = 1.4167 after four-decimal formatting. A zero
                ' design-temperature allowable gives Infinity, not an exception.
-               ShiYanYaLi = 1.25 * YeZhuJingYaLi * (ChangWuXuYongYingLi / SheJiWenDuXuYongYingLi)
+               ShiYanYaLi = 1.25 * SheJiYaLi * (ChangWuXuYongYingLi / SheJiWenDuXuYongYingLi)
             Else
-               ShiYanYaLi = 1.15 * YeZhuJingYaLi * (ChangWuXuYongYingLi / SheJiWenDuXuYongYingLi)
+               ShiYanYaLi = 1.15 * SheJiYaLi * (ChangWuXuYongYingLi / SheJiWenDuXuYongYingLi)
             End If
             ShiYanYaLi = Format(ShiYanYaLi, ".####")
             Writeini("主体设计参数", "试验压力", Str(ShiYanYaLi), RecFilePath)

@@ -80,9 +80,7 @@ Public Class 几何组合计算
     ''' Enter moves focus from factor 1 to factor 2 instead of being typed into the box.
     ''' </summary>
     Private Sub TextBoxchengzi1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxchengzi1.KeyPress
-        Dim keyval As String
-        keyval = e.KeyChar
-        If keyval = vbCr Then
+        If e.KeyChar = vbCr Then
             TextBoxchengzi2.Focus()
         End If
     End Sub
@@ -561,11 +559,9 @@ Public Class 几何组合计算
         TextBoxqiuhe.SelectAll()
     End Sub
     Private Sub TextBoxqiuhe_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxqiuhe.KeyPress
-        Dim keyval As String
-        keyval = e.KeyChar
         ' Enter copies the typed text into the single-item list as is, letting several numbers be
         ' totalled there. SelectAll makes the next typing replace the value.
-        If keyval = vbCr Then
+        If e.KeyChar = vbCr Then
             ListBoxdanxiangjieguo.Items.Add(TextBoxqiuhe.Text)
             TextBoxqiuhe.SelectAll()
         End If

@@ -32,9 +32,7 @@ Public Class 分类记录求和
         End Try
     End Sub
     Private Sub TextBoxZhiliang1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang1.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 ' Only text that IsNumeric accepts is added, and it is stored as typed. The sum
                 ' parses it again on every recompute.
@@ -174,9 +172,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub TextBoxZhiliang2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang2.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang2.Text) = True Then
                     ListBox2.Items.Add(TextBoxZhiliang2.Text)
@@ -196,9 +192,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub TextBoxZhiliang3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang3.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang3.Text) = True Then
                     ListBox3.Items.Add(TextBoxZhiliang3.Text)
@@ -218,9 +212,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub TextBoxZhiliang4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang4.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang4.Text) = True Then
                     ListBox4.Items.Add(TextBoxZhiliang4.Text)
@@ -240,9 +232,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub TextBoxZhiliang5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang5.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang5.Text) = True Then
                     ListBox5.Items.Add(TextBoxZhiliang5.Text)
@@ -262,9 +252,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub TextBoxZhiliang6_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang6.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang6.Text) = True Then
                     ListBox6.Items.Add(TextBoxZhiliang6.Text)
@@ -285,9 +273,7 @@ Public Class 分类记录求和
 
 
     Private Sub TextBoxZhiliang7_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang7.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang7.Text) = True Then
                     ListBox7.Items.Add(TextBoxZhiliang7.Text)
@@ -307,9 +293,7 @@ Public Class 分类记录求和
     End Sub
 
     Private Sub TextBoxZhiliang8_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxZhiliang8.KeyDown
-        Dim vbey As Integer
-        vbey = e.KeyValue
-        Select Case vbey
+        Select Case e.KeyValue
             Case Keys.Enter
                 If IsNumeric(TextBoxZhiliang8.Text) = True Then
                     ListBox8.Items.Add(TextBoxZhiliang8.Text)

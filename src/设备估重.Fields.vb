@@ -16,11 +16,6 @@ Partial Public Class 设备估重
     Friend WithEvents Label72 As System.Windows.Forms.Label
     Friend WithEvents Label77 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' A Dim at class level declares a Private field, so only this class can reach it. It stays
-    ''' Nothing until assigned, so a comparison with "" is True under VB string rules, but a call on
-    ''' it such as .Length fails.
-    ''' </summary>
     Dim SelectFlag As String
     '定义设备的基本信息数据表
     Dim dt筒体 As System.Data.DataTable
@@ -30,8 +25,5 @@ Partial Public Class 设备估重
     Dim dt锥段 As System.Data.DataTable
     Dim dt管板 As System.Data.DataTable
     Dim dt换热管 As System.Data.DataTable
-    ''' <summary>
-    ''' These four follow the same rule: each is a DataTable that is Nothing until it is created.
-    ''' </summary>
     Dim dt设备法兰 As System.Data.DataTable
 End Class
