@@ -42,17 +42,16 @@ Partial Public Class 设备估重
 
     Private Sub ButtonZuiDuanDengYu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonZuiDuanDengYu.Click
         Try
-            ' d and δ1 give the inner and outer diameter of the middle section; n1 is passed where
-            ' a length goes.
-            Dim d, D1, delta1, n1 As Double  '分别是顶盖短管中间段的直径、长度、厚度、和文档中数据
-            Dim D2, n2 As Double  '顶盖短管接弯头部分（文档中所说的小段）的直径、根数
+            ' d and δ1 give the inner and outer diameter of the middle section, l1 its length.
+            Dim d, D1, delta1, l1 As Double  '分别是顶盖短管中间段的直径、长度、厚度、和文档中数据
+            Dim D2, l2 As Double  '顶盖短管接弯头部分（文档中所说的小段）的直径、根数
             Dim H, ro As Double
             Dim D3, delta3 As Double '椭圆形锥体小端的直径、壁厚
             d = Val(TextBoxZuiDuanXiaoDuanZhiJing.Text)
-            n1 = Val(TextBoxZuiDuanXiaoDuanZhiBian.Text)
+            l1 = Val(TextBoxZuiDuanXiaoDuanZhiBian.Text)
             delta1 = Val(TextBoxZuiDuanXiaoDuanHouDu.Text)
             D2 = Val(TextBoxZuiDuanDaDuanZhiJing.Text)
-            n2 = Val(TextBoxZuiDuanDaDuanZhiBian.Text)
+            l2 = Val(TextBoxZuiDuanDaDuanZhiBian.Text)
             Dim delta2 As Double = Val(TextBoxZuiDuanDaDuanHouDu.Text)
             Dim D4 As Double '椭圆锥体大端直径，（文档中所指）
             D3 = Val(TextBoxZuiDuanZuiDiNeiJing.Text)
@@ -64,10 +63,9 @@ Partial Public Class 设备估重
             Dim V1, V2, V3 As Double '分别是顶盖短管的中间直径段，快速接头连接块中心孔体积，椭圆形锥体的体积
 
             ' The outer diameter is the inner diameter plus two walls: d = 50 and δ1 = 5 give 60.
-            ' n1 takes the third-argument place that the height H takes in the skirt calculation.
-            V1 = ro * Vkongxinyuanzhu(d + 2 * delta1, d, n1) * 10 ^ -9
-            ' This uses the same outer/inner rule as V1, with D2, δ2 and n2.
-            V2 = ro * Vkongxinyuanzhu(D2 + 2 * delta2, D2, n2) * 10 ^ -9
+            V1 = ro * Vkongxinyuanzhu(d + 2 * delta1, d, l1) * 10 ^ -9
+            ' This uses the same outer/inner rule as V1, with D2, δ2 and l2.
+            V2 = ro * Vkongxinyuanzhu(D2 + 2 * delta2, D2, l2) * 10 ^ -9
             ' The shell volume is taken as a surface area times the wall thickness δ3. Each
             ' diameter passed is the inner diameter plus one thickness, i.e. the mid-wall
             ' diameter: D3 = 200 and δ3 = 10 give 210.
