@@ -269,7 +269,7 @@ Module ModuleSubAndFunction
         Return 0.3
     End Function
 
-    Public Sub ButtonTooLtip(ByVal ButtonName As Button, ByVal ToolTipText As String)
+    Public Sub ButtonToolTip(ByVal ButtonName As Button, ByVal ToolTipText As String)
         ' A new ToolTip is created on every call. The delays are in milliseconds: shown for 5 s,
         ' after 1 s, with 0.5 s between controls.
         Dim ToolTip1 As New ToolTip
@@ -280,7 +280,7 @@ Module ModuleSubAndFunction
         ToolTip1.SetToolTip(ButtonName, ToolTipText)
     End Sub
 
-    Public Sub TextBoxTooLtip(ByVal TextBoxName As TextBox, ByVal ToolTipText As String)
+    Public Sub TextBoxToolTip(ByVal TextBoxName As TextBox, ByVal ToolTipText As String)
         Dim ToolTip1 As New ToolTip
         ToolTip1.AutoPopDelay = 5000
         ToolTip1.InitialDelay = 1000
@@ -289,7 +289,7 @@ Module ModuleSubAndFunction
         ToolTip1.SetToolTip(TextBoxName, ToolTipText)
     End Sub
 
-    Public Sub ComboBoxTooLtip(ByVal ComboBoxName As ComboBox, ByVal ToolTipText As String)
+    Public Sub ComboBoxToolTip(ByVal ComboBoxName As ComboBox, ByVal ToolTipText As String)
         Dim ToolTip1 As New ToolTip
         ToolTip1.AutoPopDelay = 5000
         ToolTip1.InitialDelay = 1000
@@ -298,7 +298,7 @@ Module ModuleSubAndFunction
         ToolTip1.SetToolTip(ComboBoxName, ToolTipText)
     End Sub
 
-    Public Sub PictureBoxTooLtip(ByVal PictureBoxName As PictureBox, ByVal ToolTipText As String)
+    Public Sub PictureBoxToolTip(ByVal PictureBoxName As PictureBox, ByVal ToolTipText As String)
         Dim ToolTip1 As New ToolTip
         ToolTip1.AutoPopDelay = 5000
         ToolTip1.InitialDelay = 1000

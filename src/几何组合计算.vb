@@ -11,10 +11,10 @@ Public Class 几何组合计算
         TextBoxh.Visible = False
         TextBoxd2r2.Visible = False
         TextBoxd1r1.Visible = False
-        TextBoxTooLtip(TextBoxqiuhe, "小功能提示：输入数据后回车可直接添加到单项计算结果框，该功能用于多个数据求和")
-        ButtonTooLtip(ButtonjihejieguoClipboard, "把数据复制到剪切板上")
-        ButtonTooLtip(ButtonchengzijieguoClipboard, "把数据复制到剪切板上")
-        ButtonTooLtip(ButtonqiuheClipboard, "把数据复制到剪切板上")
+        TextBoxToolTip(TextBoxqiuhe, "小功能提示：输入数据后回车可直接添加到单项计算结果框，该功能用于多个数据求和")
+        ButtonToolTip(ButtonjihejieguoClipboard, "把数据复制到剪切板上")
+        ButtonToolTip(ButtonchengzijieguoClipboard, "把数据复制到剪切板上")
+        ButtonToolTip(ButtonqiuheClipboard, "把数据复制到剪切板上")
         ' All presets load inside one Try, so a failure on any key skips every preset after it.
         ' Each group uses section 乘子n of data\chengzi under the startup folder. Key 值0 is the
         ' starting factor in the text box, and 值1 to 值5 become the combo entries.

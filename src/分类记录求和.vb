@@ -313,13 +313,13 @@ Public Class 分类记录求和
     Private Sub 分类记录求和_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Only the eight entry boxes get this hint; the name boxes at the top of each column get
         ' none.
-        TextBoxTooLtip(TextBoxZhiliang1, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang2, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang3, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang4, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang5, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang6, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang7, "按回车输入数据，按左←右→键可直接换项")
-        TextBoxTooLtip(TextBoxZhiliang8, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang1, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang2, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang3, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang4, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang5, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang6, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang7, "按回车输入数据，按左←右→键可直接换项")
+        TextBoxToolTip(TextBoxZhiliang8, "按回车输入数据，按左←右→键可直接换项")
     End Sub
 End Class
