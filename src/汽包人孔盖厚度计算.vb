@@ -20,12 +20,12 @@ Public Class 汽包人孔盖厚度计算
     End Sub
 
     Private Sub ComboBoxCaiLiao_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCaiLiao.SelectedIndexChanged
-        Dim temp As Double
-        temp = Val(TextBoxSheJiWenDu.Text)
+        Dim SheJiWenDu As Double
+        SheJiWenDu = Val(TextBoxSheJiWenDu.Text)
         Dim Down As String
         Dim Up As String
-        Down = GetDownTemperatureBound(temp)
-        Up = GetUpTemperatureBound(temp)
+        Down = GetDownTemperatureBound(SheJiWenDu)
+        Up = GetUpTemperatureBound(SheJiWenDu)
         ' Down and Up are column names from the temperature helpers and go into the SQL unquoted;
         ' only the steel name is a literal, with its single quotes doubled.
         Dim str As String = "SELECT 屈服强度,T20,厚度下限,厚度上限," & Down & "," & Up _
@@ -44,11 +44,11 @@ Public Class 汽包人孔盖厚度计算
 
     Private Sub ComboBoxHouDuFanWei_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxHouDuFanWei.SelectedIndexChanged
         Try
-            Dim temp As Double = Val(TextBoxSheJiWenDu.Text)
+            Dim SheJiWenDu As Double = Val(TextBoxSheJiWenDu.Text)
             Dim Down As String
             Dim Up As String
-            Down = GetDownTemperatureBound(temp)
-            Up = GetUpTemperatureBound(temp)
+            Down = GetDownTemperatureBound(SheJiWenDu)
+            Up = GetUpTemperatureBound(SheJiWenDu)
             ' The row is picked by the range combo's index on the last line, so this query must
             ' stay identical to the one that filled that combo, with rows in the same order.
             Dim str As String = "SELECT 屈服强度,T20,厚度下限,厚度上限," & Down & "," & Up _
@@ -64,7 +64,7 @@ Public Class 汽包人孔盖厚度计算
             Tup = Val(Mid(Up, 2, Len(Up)))
             For i = 0 To dt.Rows.Count - 1
                 ' Down and Up are read back by the same names that were put into the SELECT.
-                dt.Rows(i)("设计温度许用应力") = ChaZhi(Tdn, Tup, dt.Rows(i)(Down), dt.Rows(i)(Up), temp)
+                dt.Rows(i)("设计温度许用应力") = ChaZhi(Tdn, Tup, dt.Rows(i)(Down), dt.Rows(i)(Up), SheJiWenDu)
             Next
             TextBoxXuYongYingLi.Text = dt.Rows(ComboBoxHouDuFanWei.SelectedIndex)("设计温度许用应力")
         Catch ex As Exception
